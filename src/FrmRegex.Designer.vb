@@ -1,0 +1,64 @@
+Partial Class FrmRegex
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents M_Pic_14 As System.Windows.Forms.MenuItem
+    Friend WithEvents M_Pic_15 As System.Windows.Forms.MenuItem
+    Friend WithEvents M_Pic_16 As System.Windows.Forms.MenuItem
+    Friend WithEvents M_Vid_1 As System.Windows.Forms.MenuItem
+    Friend WithEvents M_Vid_2 As System.Windows.Forms.MenuItem
+    Friend WithEvents M_Vid_3 As System.Windows.Forms.MenuItem
+    Friend WithEvents M_Vid_4 As System.Windows.Forms.MenuItem
+    Friend WithEvents M_Vid_5 As System.Windows.Forms.MenuItem
+    Friend WithEvents M_Vid_6 As System.Windows.Forms.MenuItem
+    Friend WithEvents M_Vid_7 As System.Windows.Forms.MenuItem
+    Friend WithEvents M_Vid_8 As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuAudio As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItem12 As System.Windows.Forms.MenuItem
+    Friend WithEvents M_Aud_1 As System.Windows.Forms.MenuItem
+    Friend WithEvents M_Aud_2 As System.Windows.Forms.MenuItem
+    Friend WithEvents M_Aud_3 As System.Windows.Forms.MenuItem
+    Friend WithEvents M_Aud_4 As System.Windows.Forms.MenuItem
+    Friend WithEvents M_Aud_5 As System.Windows.Forms.MenuItem
+    Friend WithEvents M_Aud_6 As System.Windows.Forms.MenuItem
+    Friend WithEvents M_Aud_7 As System.Windows.Forms.MenuItem
+    Friend WithEvents M_Aud_8 As System.Windows.Forms.MenuItem
+    Friend WithEvents M_Aud_9 As System.Windows.Forms.MenuItem
+    Friend WithEvents M_Aud_10 As System.Windows.Forms.MenuItem
+    Friend WithEvents M_Aud_11 As System.Windows.Forms.MenuItem
+    Friend WithEvents M_Aud_12 As System.Windows.Forms.MenuItem
+    Friend WithEvents M_Aud_13 As System.Windows.Forms.MenuItem
+    Friend WithEvents M_Arc_1 As System.Windows.Forms.MenuItem
+    Friend WithEvents M_Arc_2 As System.Windows.Forms.MenuItem
+    Friend WithEvents M_Arc_3 As System.Windows.Forms.MenuItem
+    Friend WithEvents M_Arc_4 As System.Windows.Forms.MenuItem
+    Friend WithEvents M_Arc_5 As System.Windows.Forms.MenuItem
+    Friend WithEvents M_Arc_6 As System.Windows.Forms.MenuItem
+    Friend WithEvents M_Arc_7 As System.Windows.Forms.MenuItem
+    Friend WithEvents M_Arc_8 As System.Windows.Forms.MenuItem
+    Friend WithEvents M_Arc_9 As System.Windows.Forms.MenuItem
+    Friend WithEvents M_Arc_10 As System.Windows.Forms.MenuItem
+    Friend WithEvents M_Arc_11 As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuExe As System.Windows.Forms.MenuItem
+    Friend WithEvents M_Exe_1 As System.Windows.Forms.MenuItem
+    Friend WithEvents M_Exe_2 As System.Windows.Forms.MenuItem
+    Friend WithEvents M_Exe_3 As System.Windows.Forms.MenuItem
+    Friend WithEvents M_Doc_9 As System.Windows.Forms.MenuItem
+    Friend WithEvents M_Vid_9 As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuBDoc As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItem2 As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItem5 As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuBImage As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuBVideo As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuBAudio As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItem6 As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItem7 As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuBArchive As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItem9 As System.Windows.Forms.MenuItem
+    Friend WithEvents M_B_EXE As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuBCD As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItem8 As System.Windows.Forms.MenuItem
+    Friend WithEvents MB_Doc_1 As System.Windows.Forms.MenuItem
+    Friend WithEvents MB_Doc_2 As System.Windows.Forms.MenuItem
+    Friend WithEvents MB_Doc_3 As System.Windows.Forms.MenuItem
+
+End Class
