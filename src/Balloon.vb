@@ -102,8 +102,9 @@ Public Class Balloon
     Public Sub New(ByVal NI As Windows.Forms.NotifyIcon)
         Me.NotifyIcon = NI
         ' NotifyIcon does not expose its window, so the private "window" field is read by
-        ' reflection; if that field is absent, GetField returns Nothing and this line throws.
-        Wnd.AssignHandle(CType(NI.GetType.GetField("window", (System.Reflection.BindingFlags.NonPublic Or System.Reflection.BindingFlags.Instance)).GetValue(NI), System.Windows.Forms.NativeWindow).Handle)
+        ' reflection; its Handle is read late-bound, as that field is a NativeWindow on .NET
+        ' Framework and a Form under Mono. If the field is absent, this line throws.
+        Wnd.AssignHandle(NI.GetType.GetField("window", (System.Reflection.BindingFlags.NonPublic Or System.Reflection.BindingFlags.Instance)).GetValue(NI).Handle)
     End Sub
 
     Public Sub ShowBalloon(ByVal Title As String, ByVal Text As String, ByVal blnType As BalloonTypes)
@@ -111,9 +112,9 @@ Public Class Balloon
 
         ni.cbSize = Runtime.InteropServices.Marshal.SizeOf(ni)
         ' uID and hwnd must be the same pair the NotifyIcon registered with, or NIM_MODIFY targets
-        ' no icon.
-        ni.uID = CType(NotifyIcon.GetType.GetField("id", (System.Reflection.BindingFlags.NonPublic Or System.Reflection.BindingFlags.Instance)).GetValue(NotifyIcon), Integer)
-        ni.hwnd = CType(NotifyIcon.GetType.GetField("window", (System.Reflection.BindingFlags.NonPublic Or System.Reflection.BindingFlags.Instance)).GetValue(NotifyIcon), System.Windows.Forms.NativeWindow).Handle
+        ' no icon. Mono's NotifyIcon has no "id" field, and its icon then goes as 0.
+        ni.uID = CType(NotifyIcon.GetType.GetField("id", (System.Reflection.BindingFlags.NonPublic Or System.Reflection.BindingFlags.Instance))?.GetValue(NotifyIcon), Integer)
+        ni.hwnd = NotifyIcon.GetType.GetField("window", (System.Reflection.BindingFlags.NonPublic Or System.Reflection.BindingFlags.Instance)).GetValue(NotifyIcon).Handle
         ni.szInfo = Text
         ni.szInfoTitle = Title
         ni.uCallbackMessage = New IntPtr(&H200)

@@ -110,6 +110,10 @@ Public Class FrmMain
         Try
             ' Errors while deleting the temp file are ignored so that closing still goes ahead.
             File.Delete(TempFile)
+            ' The tray icon is taken down while the display is still open: under Mono, an icon
+            ' left shown is taken down by its finalizer after the display has closed, and the
+            ' program ends with an error.
+            SysTry.Visible = False
         Catch ex As Exception
         End Try
     End Sub

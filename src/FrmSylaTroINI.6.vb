@@ -419,6 +419,42 @@ Partial Public Class FrmSylaTroINI
     End Sub
 
     ''' <summary>
+    ''' Fills the Provider page from the provider.ini section named AddProvider.Text, mapping each
+    ''' value back to the index that SetProviderINI writes it from.
+    ''' </summary>
+    Private Sub GetProviderINI()
+        Try
+            Prov_Freq.Text = ProvINI.GetValue(AddProvider.Text, "freq", "").Trim : Prov_SR.Text = ProvINI.GetValue(AddProvider.Text, "sr", "").Trim
+            Dim Tmp As String = ProvINI.GetValue(AddProvider.Text, "pol", "").Trim
+            If Tmp = "V" OrElse Tmp = "v" OrElse Tmp = "1" Then
+                Prov_Pol.SelectedIndex = 0
+            ElseIf Tmp = "H" OrElse Tmp = "h" OrElse Tmp = "0" Then
+                Prov_Pol.SelectedIndex = 1
+            Else
+                Prov_Pol.SelectedIndex = -1
+            End If
+            Tmp = ProvINI.GetValue(AddProvider.Text, "fec", "").Trim
+            If Tmp = "A" OrElse Tmp = "a" OrElse Tmp = "0" Then
+                Prov_FEC.Text = "Auto"
+            ElseIf Tmp >= "1" AndAlso Tmp <= "7/8" Then
+                Prov_FEC.Text = Tmp
+            Else
+                Prov_FEC.SelectedIndex = -1
+            End If
+            ' The names are those that SetProviderINI writes for index 0 and 1; any other value
+            ' clears the box.
+            Prov_Diseqc_Position.SelectedIndex = Array.IndexOf(New String() {"POSITION_A", "POSITION_B"}, ProvINI.GetValue(AddProvider.Text, "diseqc_position", "").Trim)
+            Prov_Diseqc_Option.SelectedIndex = Array.IndexOf(New String() {"OPTION_A", "OPTION_B"}, ProvINI.GetValue(AddProvider.Text, "diseqc_option", "").Trim)
+            Prov_Diseqc_Band.SelectedIndex = Array.IndexOf(New String() {"LOW_BAND", "HIGH_BAND"}, ProvINI.GetValue(AddProvider.Text, "diseqc_band", "").Trim)
+            Prov_Diseqc_Pol.SelectedIndex = Array.IndexOf(New String() {"VERTICAL", "HORIZONTAL"}, ProvINI.GetValue(AddProvider.Text, "diseqc_pol", "").Trim)
+            Prov_ListPid.Items.Clear()
+            List = GetList(ProvINI.GetValue(AddProvider.Text, "pids", ""))
+            If List IsNot Nothing Then Prov_ListPid.Items.AddRange(List)
+            ListPidChanged(0)
+        Catch ex As Exception : End Try
+    End Sub
+
+    ''' <summary>
     ''' Any index other than 0 or 1, including -1 after a clear, stores vbNullString.
     ''' </summary>
     Private Sub Diseqc_Position_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Diseqc_Position.SelectedIndexChanged

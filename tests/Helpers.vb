@@ -1,0 +1,55 @@
+Imports System.IO
+Imports System.Reflection
+Imports System.Runtime.InteropServices
+
+' The forms share the program's module variables, so the tests run one at a time.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Reaches the forms' private parts, and catches what the stand-ins write to the native
+''' standard error.
+''' </summary>
+Module Helpers
+    Private Const Flags As BindingFlags = BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance
+
+    Function Field(ByVal Owner As Object, ByVal Name As String) As Object
+        Return Owner.GetType.GetField(Name, Flags).GetValue(Owner)
+    End Function
+
+    Function Invoke(ByVal Owner As Object, ByVal Name As String, ByVal ParamArray Args() As Object) As Object
+        Return Owner.GetType.GetMethod(Name, Flags).Invoke(Owner, Args)
+    End Function
+
+    <DllImport("libc")> Private Function dup(ByVal fd As Integer) As Integer : End Function
+    <DllImport("libc")> Private Function dup2(ByVal fd As Integer, ByVal fd2 As Integer) As Integer : End Function
+
+    ''' <summary>
+    ''' Runs Work with the process's standard error sent to a file, and returns what was written.
+    ''' </summary>
+    Function NativeStderr(ByVal Work As Action) As String
+        Dim Log As String = Path.GetTempFileName()
+        Dim Saved As Integer = dup(2)
+        Using Sink As New FileStream(Log, FileMode.Create)
+            dup2(Sink.SafeFileHandle.DangerousGetHandle().ToInt32, 2)
+            Try
+                Work()
+            Finally
+                dup2(Saved, 2)
+            End Try
+        End Using
+        Return File.ReadAllText(Log)
+    End Function
+
+    ''' <summary>
+    ''' A new folder holding the given files, as name and text pairs, and ending with "\" as
+    ''' Setting makes SylaTro_Path.
+    ''' </summary>
+    Function Folder(ByVal ParamArray NameAndText() As String) As String
+        Dim Dir As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
+        Directory.CreateDirectory(Dir)
+        For i As Integer = 0 To NameAndText.Length - 1 Step 2
+            File.WriteAllText(Path.Combine(Dir, NameAndText(i)), NameAndText(i + 1))
+        Next
+        Return Dir & "\"
+    End Function
+End Module
