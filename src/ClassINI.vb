@@ -2,14 +2,16 @@
 ''' Reads and writes one INI file through the kernel32 profile functions.
 ''' </summary>
 Public Class ClassINI
-    Private Declare Function WritePrivateProfileString Lib "kernel32" (ByVal pSection As String, _
-                                                                    ByVal pKey As String, _
-                                                                    ByVal pValue As String, _
+    ' Section, key, default and value go as plain ANSI strings (LPStr) rather than as Declare's
+    ' VBByRefStr, which under Mono cannot pass Nothing, the null that lists and deletes rely on.
+    Private Declare Function WritePrivateProfileString Lib "kernel32" (<Runtime.InteropServices.MarshalAs(Runtime.InteropServices.UnmanagedType.LPStr)> ByVal pSection As String, _
+                                                                    <Runtime.InteropServices.MarshalAs(Runtime.InteropServices.UnmanagedType.LPStr)> ByVal pKey As String, _
+                                                                    <Runtime.InteropServices.MarshalAs(Runtime.InteropServices.UnmanagedType.LPStr)> ByVal pValue As String, _
                                                                     ByVal pFile As String) As Integer
 
-    Private Declare Function GetPrivateProfileString Lib "kernel32" (ByVal pSection As String, _
-                                                                  ByVal pKey As String, _
-                                                                  ByVal pDefault As String, _
+    Private Declare Function GetPrivateProfileString Lib "kernel32" (<Runtime.InteropServices.MarshalAs(Runtime.InteropServices.UnmanagedType.LPStr)> ByVal pSection As String, _
+                                                                  <Runtime.InteropServices.MarshalAs(Runtime.InteropServices.UnmanagedType.LPStr)> ByVal pKey As String, _
+                                                                  <Runtime.InteropServices.MarshalAs(Runtime.InteropServices.UnmanagedType.LPStr)> ByVal pDefault As String, _
                                                                   ByVal prReturn As Byte(), _
                                                                   ByVal pBufferLen As Integer, _
                                                                   ByVal pFile As String) As Integer

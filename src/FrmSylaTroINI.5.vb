@@ -5,6 +5,109 @@ Imports System.Runtime.InteropServices
 Partial Public Class FrmSylaTroINI
     Inherits System.Windows.Forms.Form
 
+#Region " Load From INI File "
+    ''' <summary>
+    ''' Fills every page from sylatro.ini and provider.ini. sylatro.ini has no section line, so its
+    ''' text is read through TempFile under "[Main]", the 6 characters that SaveChaned drops when it
+    ''' copies TempFile back to PathINI.
+    ''' </summary>
+    Private Sub FrmSylaTroINI_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        If PathINI = Nothing Then PathINI = FilePath("sylatro.ini", False)
+        If PathProvider = Nothing Then PathProvider = FilePath("provider.ini", False)
+        Dim IniText As String = ""
+        If File.Exists(PathINI) Then IniText = File.ReadAllText(PathINI)
+        File.WriteAllText(TempFile, "[Main]" & vbCrLf & IniText)
+        INI = New ClassINI(TempFile)
+        ProvINI = New ClassINI(PathProvider)
+
+        Dim Sections As Array = Nothing
+        ProvINI.GetSections(Sections)
+        ProviderList.Items.Clear()
+        Provider.Items.Clear()
+        For Each Name As String In Sections
+            If Name <> "" Then ProviderList.Items.Add(Name) : Provider.Items.Add(Name)
+        Next
+
+        ' These fields are named after their keys.
+        For Each Field As Control In New Control() {err_dump_period, autosave_time, incomplete_min_size, tcp_timeout, rep_timeout, _
+                timeout_100k, timeout_500k, timeout_1m, timeout_5m, timeout_100m, timeout_500m, ww, wh, font_size, temp, ok, incomplete, name_format}
+            Field.Text = INI.GetValue("Main", Field.Name, "").Trim
+        Next
+        For Each Box As CheckBox In New CheckBox() {save_segments, processor, http, nntp}
+            Box.Checked = INI.GetValue("Main", Box.Name, "").Trim = "1"
+        Next
+        streamreader.Text = INI.GetValue("Main", "streamreader.dll", "").Trim
+        incomplete_.Text = INI.GetValue("Main", "incomplete_%", "").Trim
+        font_type.Text = INI.GetValue("Main", "font", "").Trim
+        w_refresh.Text = INI.GetValue("Main", "refresh", "").Trim
+
+        GetColor("c_bg", False, c_bg)
+        GetColor("c_stat_bg", False, c_stat_bg, c_stat_text)
+        GetColor("c_stat_text", True, c_stat_text, c_stat_bg)
+        GetColor("c_cat_bg", False, c_cat_bg, c_cat_text2, c_cat_text2_0, c_cat_text1)
+        GetColor("c_cat_cursor1", False, c_cat_cursor1)
+        GetColor("c_cat_cursor2", False, c_cat_cursor2)
+        GetColor("c_cat_text1", True, c_cat_text1, c_cat_cursor1, c_cat_cursor2)
+        GetColor("c_cat_text2", True, c_cat_text2, c_cat_text2_0)
+        GetColor("c_bar1", False, c_bar1, c_bar1_1, c_bar1_2, c_bar1_3)
+        GetColor("c_bar2", False, c_bar2, c_bar2_1, c_bar2_2, c_bar2_3)
+        GetColor("c_sort_eq", False, c_sort_eq)
+        GetColor("c_file_cursor", False, c_file_cursor)
+        GetColor("c_keep", False, c_keep)
+        GetColor("c_fade", False, c_fade)
+        GetColor("fade_max", False, fade_max)
+        GetColor("fade_step", False, fade_step)
+        GetColor("fade_t1", False, fade_t1)
+
+        Dim Lnb() As String = (INI.GetValue("Main", "lnb", "") & ",,").Split(","c)
+        LowBand.Text = Lnb(0).Trim : HighBand.Text = Lnb(1).Trim : WideBand.Text = Lnb(2).Trim
+
+        ' Picking the provider fills the Transponder page from provider.ini; the file's own tuner,
+        ' diseqc and pids then take its place, each read back as SetINI writes it.
+        Provider.SelectedIndex = Provider.FindStringExact(INI.GetValue("Main", "provider", "").Trim)
+        Dim Tuner() As String = (INI.GetValue("Main", "tuner", "").Trim & "   ").Split(" "c)
+        Freq.Text = Tuner(0) : SR.Text = Tuner(2)
+        Pol.SelectedIndex = Array.IndexOf(New String() {"V", "H"}, Tuner(1).ToUpper)
+        If Tuner(3).ToUpper = "A" Then Fec.Text = "Auto" Else Fec.Text = Tuner(3)
+        ' "band,pol,pos,opt", or the position alone.
+        Dim DiSEqC() As String = INI.GetValue("Main", "diseqc", "").Trim.Split(","c)
+        If DiSEqC.Length < 4 Then DiSEqC = New String() {"", "", DiSEqC(0), ""}
+        Diseqc_Band.SelectedIndex = Array.IndexOf(New String() {"LOW_BAND", "HIGH_BAND"}, DiSEqC(0))
+        Diseqc_Pol.SelectedIndex = Array.IndexOf(New String() {"VERTICAL", "HORIZONTAL"}, DiSEqC(1))
+        Diseqc_Position.SelectedIndex = Array.IndexOf(New String() {"POSITION_A", "POSITION_B"}, DiSEqC(2))
+        Diseqc_Option.SelectedIndex = Array.IndexOf(New String() {"OPTION_A", "OPTION_B"}, DiSEqC(3))
+        ListPid.Items.Clear()
+        List = GetList(INI.GetValue("Main", "pids", ""))
+        If List IsNot Nothing Then ListPid.Items.AddRange(List)
+
+        ' Btn_Reset restores the loaded file name format.
+        FileNF = name_format.Text
+        ColorDLG.CustomColors = Colors
+        TV.SelectedNode = TV.Nodes(0)
+        Panel_Main.BringToFront()
+        GroupInfo.BringToFront()
+        ListPidChanged(0)
+        ListPidChanged(1)
+    End Sub
+
+    ''' <summary>
+    ''' Puts a colour key ("0x" and VBToHTML's six digits) back as the back or fore colour of its
+    ''' swatch and of the companions that the swatch's Click handler keeps in step. A missing key
+    ''' leaves them as they are.
+    ''' </summary>
+    Private Sub GetColor(ByVal Key As String, ByVal Fore As Boolean, ByVal ParamArray Swatches() As Label)
+        Dim Value As String = INI.GetValue("Main", Key, "").Trim
+        If Value.Length < 3 Then Exit Sub
+        For Each Swatch As Label In Swatches
+            If Fore Then
+                Swatch.ForeColor = ColorTranslator.FromHtml("#" & Value.Substring(2))
+            Else
+                Swatch.BackColor = ColorTranslator.FromHtml("#" & Value.Substring(2))
+            End If
+        Next
+    End Sub
+#End Region
+
 #Region " Save As INI File "
     ''' <summary>
     ''' Checks the required fields in a fixed order and stops at the first one that is missing. It
@@ -113,6 +216,7 @@ Partial Public Class FrmSylaTroINI
             Info(1, "Select Polarization.")
             Return
         ElseIf Fec.Text = "" Or Fec.Text = " " Then
+            NoError = False
             Panel_Transponder.BringToFront()
             GroupInfo.BringToFront()
             Fec.Focus()
@@ -242,6 +346,11 @@ Partial Public Class FrmSylaTroINI
         If autosave_time.Text <> "" Then
             INI.SetValue("Main", "autosave_time", autosave_time.Text)
         End If
+        INI.SetValue("Main", "incomplete_min_size", incomplete_min_size.Text)
+        ' The Time Out fields are named after their keys.
+        For Each Field As TextBox In New TextBox() {tcp_timeout, rep_timeout, timeout_100k, timeout_500k, timeout_1m, timeout_5m, timeout_100m, timeout_500m}
+            If Field.Text <> "" Then INI.SetValue("Main", Field.Name, Field.Text)
+        Next
         INI.SetValue("Main", "save_segments", "1")
         INI.SetValue("Main", "incomplete_%", incomplete_.Text)
         If save_segments.Checked = True Then
@@ -301,25 +410,26 @@ Partial Public Class FrmSylaTroINI
             INI.SetValue("Main", "provider", Provider.Text)
         End If
         Dim PolTrans As String = Nothing
-        ' Index 0 is written as H and 1 as V. Any other index leaves PolTrans Nothing, so that
-        ' slot in the tuner line is empty.
+        ' Index 0 (Vertical) is written as V and 1 (Horizontal) as H. Any other index leaves PolTrans
+        ' Nothing, so that slot in the tuner line is empty.
         Select Case Pol.SelectedIndex
             Case 0
-                PolTrans = "H"
-            Case 1
                 PolTrans = "V"
+            Case 1
+                PolTrans = "H"
         End Select
         Dim Fec_ As String = Nothing
-        ' "Auto" is written as "A", and a value from 1 to 7 is written as typed. Anything else
-        ' leaves Fec_ Nothing, and the tuner line then ends after the symbol rate and a space.
+        ' "Auto" is written as "A", and a text from "1" to "7/8", such as the items "3/4" to "7/8",
+        ' is written as typed. Anything else leaves Fec_ Nothing, and the tuner line then ends
+        ' after the symbol rate and a space.
         Select Case Fec.Text
             Case "Auto"
                 Fec_ = "A"
-            Case 1 To 7
+            Case "1" To "7/8"
                 Fec_ = Fec.Text
         End Select
         ' Space-separated "freq pol sr fec", e.g. Freq 11000, Pol index 0, SR 27500 and Auto give
-        ' "11000 H 27500 A".
+        ' "11000 V 27500 A".
         INI.SetValue("Main", "tuner", Freq.Text & " " & PolTrans & " " & SR.Text & " " & Fec_)
         ' sDiSEqC is built from the DiSEqC_* fields, not from the combo boxes checked above. With
         ' no position nothing is written. With band, pol and option all set it is
@@ -353,12 +463,6 @@ Partial Public Class FrmSylaTroINI
         PolTrans = Nothing
         Fec_ = Nothing
         sDiSEqC = Nothing
-        ' The DiSEqC fields are cleared only after "diseqc" is written, so the next save rebuilds
-        ' the string from fresh values.
-        DiSEqC_Opt = Nothing
-        DiSEqC_Pos = Nothing
-        DiSEqC_sPol = Nothing
-        DiSEqC_sBand = Nothing
 
         ' The form closes only after every key has been written.
         If SaveAndClose = True Then
@@ -478,8 +582,8 @@ Partial Public Class FrmSylaTroINI
         ProvINI.SetValue(AddProvider.Text, "freq", Prov_Freq.Text)
         ProvINI.SetValue(AddProvider.Text, "sr", Prov_SR.Text)
 
-        ' The index order here (0 = V, 1 = H) is the reverse of Pol in SetINI. Each combo's item
-        ' order must match its own mapping.
+        ' The index order (0 = V, 1 = H) follows the items, Vertical then Horizontal, as Pol does in
+        ' SetINI.
         Select Case Prov_Pol.SelectedIndex
             Case 0
                 ProvINI.SetValue(AddProvider.Text, "pol", "V")
@@ -490,7 +594,7 @@ Partial Public Class FrmSylaTroINI
         Select Case Prov_FEC.Text
             Case "Auto"
                 ProvINI.SetValue(AddProvider.Text, "fec", "A")
-            Case 1 To 7
+            Case "1" To "7/8"
                 ProvINI.SetValue(AddProvider.Text, "fec", Prov_FEC.Text)
         End Select
         ' Validation above looks at Text, but the value written comes from SelectedIndex. Index 0
@@ -541,11 +645,12 @@ Partial Public Class FrmSylaTroINI
 
         sID = Nothing
 
-        ' ReadOnly False means a new provider name is being typed. It is added to the list once,
+        ' ReadOnly False means a new provider name is being typed. It is added to the lists once,
         ' then ReadOnly is set to True, so saving the same provider again does not add a second
         ' entry.
         If AddProvider.ReadOnly = False Then
             ProviderList.Items.Add(AddProvider.Text)
+            Provider.Items.Add(AddProvider.Text)
         End If
 
         ' After a save the provider is locked: its name becomes read-only, the save button is

@@ -369,7 +369,7 @@ Partial Public Class FrmSylaTroINI
             Tmp = ProvINI.GetValue(Provider.Text, "fec", "").Trim
             If Tmp = "A" OrElse Tmp = "a" OrElse Tmp = "0" Then
                 Fec.Text = "Auto"
-            ElseIf Tmp >= "1" AndAlso Tmp <= "7" Then
+            ElseIf Tmp >= "1" AndAlso Tmp <= "7/8" Then
                 Fec.Text = ProvINI.GetValue(Provider.Text, "fec", "").Trim
             Else
                 Fec.SelectedIndex = -1
@@ -490,9 +490,9 @@ Partial Public Class FrmSylaTroINI
     Private Sub Diseqc_Pol_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Diseqc_Pol.SelectedIndexChanged
         Select Case Diseqc_Pol.SelectedIndex
             Case 0
-                DiSEqC_sPol = "HORIZONTAL"
-            Case 1
                 DiSEqC_sPol = "VERTICAL"
+            Case 1
+                DiSEqC_sPol = "HORIZONTAL"
             Case Else
                 DiSEqC_sPol = vbNullString
         End Select

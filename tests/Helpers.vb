@@ -52,4 +52,46 @@ Module Helpers
         Next
         Return Dir & "\"
     End Function
+
+    ''' <summary>
+    ''' A new folder holding a copy of the example's four files, and the program's paths pointed at
+    ''' it as Setting points them.
+    ''' </summary>
+    Function Example() As String
+        Variables.SylaTro_Path = Folder()
+        For Each Name As String In New String() {"sylatro.ini", "provider.ini", "regex.txt", "rules.txt"}
+            File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, Name), Variables.SylaTro_Path & Name)
+        Next
+        Variables.PathINI = Variables.SylaTro_Path & "sylatro.ini"
+        Variables.PathProvider = Variables.SylaTro_Path & "provider.ini"
+        Variables.PathRegex = Variables.SylaTro_Path & "regex.txt"
+        Variables.PathRules = Variables.SylaTro_Path & "rules.txt"
+        Return Variables.SylaTro_Path
+    End Function
+
+    ''' <summary>
+    ''' Opens Dialog as the program does, with ShowDialog, runs Work once it is shown, then closes
+    ''' it; a failure in Work is thrown here.
+    ''' </summary>
+    Sub WhileShown(ByVal Dialog As Form, ByVal Work As Action)
+        Dim Failure As Exception = Nothing
+        Dim Run As Action = Sub()
+                                Try
+                                    Work()
+                                Catch ex As Exception
+                                    Failure = ex
+                                End Try
+                                Dialog.Close()
+                            End Sub
+        Dim Shown As EventHandler = Sub()
+                                        If Dialog.Visible Then Dialog.BeginInvoke(Run)
+                                    End Sub
+        AddHandler Dialog.VisibleChanged, Shown
+        Try
+            Dialog.ShowDialog()
+        Finally
+            RemoveHandler Dialog.VisibleChanged, Shown
+        End Try
+        If Failure IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(Failure).Throw()
+    End Sub
 End Module
