@@ -123,7 +123,15 @@ Public Class FrmMain
     End Sub
 
     Private Sub BtnOpt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_Seting.Click
-        Me.FrmSetting.ShowDialog()
+        ' Ok on a folder that exists moves the four files there; Cancel changes nothing. Mono keeps
+        ' the result of the last opening, which a Cancel after an earlier Ok would return again.
+        Me.FrmSetting.DialogResult = Windows.Forms.DialogResult.None
+        If Me.FrmSetting.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            PathINI = SylaTro_Path & "sylatro.ini"
+            PathRegex = SylaTro_Path & "regex.txt"
+            PathRules = SylaTro_Path & "rules.txt"
+            PathProvider = SylaTro_Path & "provider.ini"
+        End If
     End Sub
     Private Sub Btn_Rules_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_Rules.Click
         Me.FrmRules.ShowDialog()

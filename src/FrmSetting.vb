@@ -25,7 +25,8 @@ Public Class FrmSetting
             Exit Sub
         End If
 
-        Me.Close()
+        ' A modal dialog closes when its result is set, and FrmMain takes OK as the new folder.
+        Me.DialogResult = Windows.Forms.DialogResult.OK
 
     End Sub
 

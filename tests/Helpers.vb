@@ -94,4 +94,36 @@ Module Helpers
         End Try
         If Failure IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(Failure).Throw()
     End Sub
+
+    ''' <summary>
+    ''' Runs Work, answering each message box that it opens with the box's default button, and
+    ''' returns the boxes' captions.
+    ''' </summary>
+    Function Answering(ByVal Work As Action) As List(Of String)
+        Dim Captions As New List(Of String)
+        Dim Clock As New Timer With {.Interval = 100}
+        AddHandler Clock.Tick, Sub()
+                                   For Each Box As Form In Application.OpenForms.Cast(Of Form).ToArray
+                                       If Box.GetType.Assembly Is GetType(Form).Assembly Then Captions.Add(Box.Text) : Box.Close()
+                                   Next
+                               End Sub
+        Clock.Start()
+        Try
+            Work()
+        Finally
+            Clock.Dispose()
+        End Try
+        Return Captions
+    End Function
+
+    ''' <summary>
+    ''' The main window, shown as Main shows it. A main window closed before deleted the temp file
+    ''' that the program makes once at its start, so it is made again.
+    ''' </summary>
+    Function ShownMain() As FrmMain
+        File.WriteAllText(Variables.TempFile, "")
+        Dim Main As New FrmMain
+        Main.Show()
+        Return Main
+    End Function
 End Module

@@ -2,8 +2,8 @@ Public Class StartTests
     <Fact>
     Public Sub MainWindowLoadsWithPathsBesideTheProgramAndShowsTheBalloon()
         Variables.SylaTro_Path = Nothing
-        Dim Main As New FrmMain
-        Dim Shell As String = NativeStderr(Sub() Main.Show())
+        Dim Main As FrmMain = Nothing
+        Dim Shell As String = NativeStderr(Sub() Main = ShownMain())
         Try
             Assert.True(Main.Visible)
             Dim Beside As String = Application.StartupPath & "\"
