@@ -123,30 +123,7 @@ Partial Public Class FrmRegex
             Dim writer As New StreamWriter(PathRegex)
             Dim i As Integer
             For i = 0 To List_Regex.Items.Count - 1
-                Item = CType(List_Regex.Items.Item(i), GetList)
-                sColor = Item.Color()
-                ' Any type other than Begin, including an empty one, is written as t and is read
-                ' back as Mime.
-                If Item.Type = "Begin" Then
-                    sType = " b "
-                Else : sType = " t "
-                End If
-                sContent = Item.Content()
-                sExt = Item.Ext()
-                sGExt = Item.GExt()
-                sGAll = Item.GAll()
-                If Item.Block.Trim = "BLOCK" Then
-                    ' A blocked rule keeps only its colour and pattern; its extension, group and
-                    ' ALL flag are not written.
-                    writer.WriteLine(sColor & sType & sContent & vbTab & vbTab & "BLOCK")
-                Else
-                    ' A separator is added only in front of a non-empty group or ALL. A plain rule
-                    ' is therefore saved as "8080C0 t text/plain\t\ttxt".
-                    If sGExt.Trim.Length > 0 Then sGExt = ";" & sGExt
-                    If sGAll.Trim.Length > 0 Then sGAll = ";" & sGAll
-                    Dim str As String = sColor & sType & sContent & vbTab & vbTab & sExt & sGExt & sGAll
-                    writer.WriteLine(str)
-                End If
+                writer.WriteLine(RegexLine(CType(List_Regex.Items.Item(i), GetList)))
             Next
             writer.Close()
         Catch ex As Exception
@@ -154,6 +131,25 @@ Partial Public Class FrmRegex
         End Try
         '-----------------------------------------------
     End Sub
+
+    ''' <summary>
+    ''' The line that SaveRegex writes for a rule, and Text_File shows.
+    ''' </summary>
+    Private Function RegexLine(ByVal Rule As GetList) As String
+        ' Any type other than Begin, including an empty one, is written as t and is read back as
+        ' Mime.
+        Dim Kind As String = " t "
+        If Rule.Type = "Begin" Then Kind = " b "
+        ' A blocked rule keeps only its colour and pattern; its extension, group and ALL flag are
+        ' not written.
+        If Rule.Block.Trim = "BLOCK" Then Return Rule.Color & Kind & Rule.Content & vbTab & vbTab & "BLOCK"
+        ' A separator is added only in front of a non-empty group or ALL. A plain rule is therefore
+        ' saved as "8080C0 t text/plain\t\ttxt".
+        Dim Group As String = Rule.GExt, All As String = Rule.GAll
+        If Group.Trim.Length > 0 Then Group = ";" & Group
+        If All.Trim.Length > 0 Then All = ";" & All
+        Return Rule.Color & Kind & Rule.Content & vbTab & vbTab & Rule.Ext & Group & All
+    End Function
 
 #End Region
 #Region "Button Add /Edit /Del"
@@ -268,6 +264,7 @@ Partial Public Class FrmRegex
             Btn_Del.Enabled = List_Regex.SelectedIndex >= 0
             Btn_Edit.Enabled = List_Regex.SelectedIndex >= 0
             Lab_Counter.Text = CStr(List_Regex.Items.Count - 1) & " : " & CStr(List_Regex.SelectedIndex)
+            Text_File.Text = RegexLine(Item)
             sType = Item.Type()
             Select Case sType
                 Case "Begin"
@@ -652,6 +649,34 @@ Partial Public Class FrmRegex
         Text_Content.Text = "application/msword"
         Text_Ext.Text = "doc"
         Text_GExt.Text = "Documents"
+    End Sub
+
+    ''' <summary>
+    ''' Fills the rule from any other suggestion as M_Doc_1_Click does: the caption's text before its
+    ''' tabs is the pattern, the text after them the extension, and the parent menu's caption the
+    ''' group.
+    ''' </summary>
+    Private Sub Suggestion_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _
+        M_Doc_2.Click, M_Doc_3.Click, M_Doc_4.Click, M_Doc_5.Click, M_Doc_6.Click, M_Doc_7.Click, M_Doc_8.Click, M_Doc_9.Click, _
+        M_Txt_1.Click, M_Txt_2.Click, M_Txt_3.Click, M_Txt_4.Click, M_Txt_5.Click, M_Txt_6.Click, M_Txt_7.Click, M_Txt_8.Click, M_Txt_9.Click, M_Txt_10.Click, _
+        M_Pic_1.Click, M_Pic_2.Click, M_Pic_3.Click, M_Pic_4.Click, M_Pic_5.Click, M_Pic_6.Click, M_Pic_7.Click, M_Pic_8.Click, _
+        M_Pic_9.Click, M_Pic_10.Click, M_Pic_11.Click, M_Pic_12.Click, M_Pic_13.Click, M_Pic_14.Click, M_Pic_15.Click, M_Pic_16.Click, _
+        M_Vid_1.Click, M_Vid_2.Click, M_Vid_3.Click, M_Vid_4.Click, M_Vid_5.Click, M_Vid_6.Click, M_Vid_7.Click, M_Vid_8.Click, M_Vid_9.Click, _
+        M_Aud_1.Click, M_Aud_2.Click, M_Aud_3.Click, M_Aud_4.Click, M_Aud_5.Click, M_Aud_6.Click, M_Aud_7.Click, _
+        M_Aud_8.Click, M_Aud_9.Click, M_Aud_10.Click, M_Aud_11.Click, M_Aud_12.Click, M_Aud_13.Click, _
+        M_Arc_1.Click, M_Arc_2.Click, M_Arc_3.Click, M_Arc_4.Click, M_Arc_5.Click, M_Arc_6.Click, _
+        M_Arc_7.Click, M_Arc_8.Click, M_Arc_9.Click, M_Arc_10.Click, M_Arc_11.Click, M_Exe_1.Click, M_Exe_2.Click, M_Exe_3.Click, _
+        MB_Doc_1.Click, MB_Doc_2.Click, MB_Doc_3.Click, MB_Doc_4.Click, MB_Doc_5.Click, MB_Doc_6.Click, MB_Doc_7.Click, _
+        MB_Pic_1.Click, MB_Pic_2.Click, MB_Pic_3.Click, MB_Pic_4.Click, MB_Pic_5.Click, _
+        MB_Vid_1.Click, MB_Vid_2.Click, MB_Vid_3.Click, MB_Vid_4.Click, MB_Vid_5.Click, _
+        MB_Aud_1.Click, MB_Aud_2.Click, MB_Aud_3.Click, MB_Aud_4.Click, MB_Aud_5.Click, MB_Aud_6.Click, _
+        MB_Arc_1.Click, MB_Arc_2.Click, MB_Arc_3.Click, MB_Arc_4.Click, MB_Arc_5.Click, MB_Arc_6.Click, MB_Arc_7.Click, _
+        MB_CD_1.Click, MB_CD_2.Click, MB_CD_3.Click, MB_Exe_1.Click, MB_Exe_2.Click
+        Dim Caption As String = CType(sender, MenuItem).Text
+        Text_Color.Text = "8080C0"
+        Text_Content.Text = Caption.Substring(0, Caption.IndexOf(vbTab))
+        Text_Ext.Text = Caption.Substring(Caption.LastIndexOf(vbTab) + 1).ToLower
+        Text_GExt.Text = CType(CType(sender, MenuItem).Parent, MenuItem).Text
     End Sub
 
 #End Region

@@ -89,6 +89,29 @@ Partial Public Class FrmRegex
 
     End Sub
 
+    ''' <summary>
+    ''' Draws each rule in the columns that List_header names: its allow or blocked image, a swatch
+    ''' of its colour with the hex text, then Ext, Group, Type and Content.
+    ''' </summary>
+    Private Sub List_Regex_DrawItem(ByVal sender As Object, ByVal e As System.Windows.Forms.DrawItemEventArgs) Handles List_Regex.DrawItem
+        If e.Index < 0 Then Exit Sub
+        Dim Rule As GetList = CType(List_Regex.Items(e.Index), GetList)
+        Dim Spaces As New StringFormat(StringFormatFlags.MeasureTrailingSpaces)
+        Dim Column = Function(Name As String) e.Graphics.MeasureString(List_header.Text.Substring(0, List_header.Text.IndexOf(Name)), List_header.Font, New PointF(0, 0), Spaces).Width
+        Dim Brush As New SolidBrush(e.ForeColor)
+        e.DrawBackground()
+        If Rule.Pic IsNot Nothing Then e.Graphics.DrawImage(Rule.Pic, Column("B"), e.Bounds.Top, e.Bounds.Height, e.Bounds.Height)
+        Try
+            e.Graphics.FillRectangle(New SolidBrush(ColorTranslator.FromHtml("#" & Rule.Color)), Column("Color"), e.Bounds.Top + 2, 8, e.Bounds.Height - 4)
+        Catch : End Try
+        e.Graphics.DrawString(Rule.Color & "", e.Font, Brush, Column("Color") + 9, e.Bounds.Top)
+        e.Graphics.DrawString(Rule.Ext & "", e.Font, Brush, Column("Ext"), e.Bounds.Top)
+        e.Graphics.DrawString(Rule.GExt & "", e.Font, Brush, Column("Group"), e.Bounds.Top)
+        e.Graphics.DrawString(Rule.Type & "", e.Font, Brush, Column("Type"), e.Bounds.Top)
+        e.Graphics.DrawString(Rule.Content & "", e.Font, Brush, Column("Content"), e.Bounds.Top)
+        e.DrawFocusRectangle()
+    End Sub
+
     Private Sub Splitter_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Splitter.Click
         ' Height 280 is the only record of whether the edit panel is open. Hover and leave test
         ' the same value, so change all three together.
