@@ -438,6 +438,8 @@ Public Class FrmRules
 
     Private Sub SaveChanged()
         FileLine()
+        ' The check mark of a new or edited row is Allow's, taken before the list moves.
+        Dim Allowed As Boolean = State
         Dim SelIndex As Integer = List_Rules.SelectedIndex
         If SelIndex < 0 Then SelIndex = 0
         Try
@@ -450,7 +452,7 @@ Public Class FrmRules
                             ' The new row goes in front of the selected row, or at the top when
                             ' nothing is selected.
                             List_Rules.Items.Insert(SelIndex, New GetList(sView, sFrom.Trim(CChar(vbTab)), sIP, sMin, sMax, _
-                             sFilter, sBlock)) : List_Rules.SelectedIndex = SelIndex
+                             sFilter, sBlock)) : List_Rules.SetItemChecked(SelIndex, Allowed) : List_Rules.SelectedIndex = SelIndex
                         Else
                             MessageBox.Show("That Line is already exist in the list.", _
                             "Found", MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -470,7 +472,7 @@ Public Class FrmRules
                                 ' would delete the wrong row.
                                 List_Rules.Items.Insert(SelIndex, New GetList(sView, sFrom.Trim(CChar(vbTab)), sIP, sMin, sMax, _
                                 sFilter, sBlock))
-                                List_Rules.Items.RemoveAt(SelIndex + 1) : List_Rules.SelectedIndex = SelIndex
+                                List_Rules.Items.RemoveAt(SelIndex + 1) : List_Rules.SetItemChecked(SelIndex, Allowed) : List_Rules.SelectedIndex = SelIndex
                             Else
                                 MessageBox.Show("That Line is already exist in the list.", _
                                 "Found", MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -602,11 +604,11 @@ Public Class FrmRules
     End Sub
 
     Private Sub CleanMem()
-        ' Clears the shared working fields before closing. CharSize and Res become Nothing, so the
-        ' form must not handle input after this.
+        ' Clears the shared working fields before closing. CharSize and Res stay, as FrmMain opens
+        ' this same form again.
         Rules = Nothing : I = Nothing : BTN = Nothing : sView = Nothing : sAllow = Nothing
         sFrom = Nothing : sIP = Nothing : State = Nothing : sMin = Nothing : sMax = Nothing
-        sFilter = Nothing : sBlock = Nothing : CharSize = Nothing : Res = Nothing
+        sFilter = Nothing : sBlock = Nothing
     End Sub
 
 #End Region
