@@ -117,11 +117,12 @@ Module Helpers
     End Function
 
     ''' <summary>
-    ''' The main window, shown as Main shows it. A main window closed before deleted the temp file
-    ''' that the program makes once at its start, so it is made again.
+    ''' The main window, shown as Main shows it at the program's start: with no SylaTro folder yet,
+    ''' and with the temp file that a main window closed before has deleted made again.
     ''' </summary>
     Function ShownMain() As FrmMain
         File.WriteAllText(Variables.TempFile, "")
+        Variables.SylaTro_Path = Nothing
         Dim Main As New FrmMain
         Main.Show()
         Return Main
