@@ -353,105 +353,88 @@ Partial Public Class FrmSylaTroINI
 
 #End Region
     Private Sub Provider_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Provider.SelectedIndexChanged
+        ShowProvider(Provider.Text, Freq, SR, Pol, Fec, Diseqc_Position, Diseqc_Option, Diseqc_Band, Diseqc_Pol, ListPid, 1)
+    End Sub
+
+    ''' <summary>
+    ''' Fills the Transponder page (ListSide 1) or the Provider page (ListSide 0, GetProviderINI)
+    ''' from the provider.ini section named Section, mapping each value back to the index that
+    ''' SetProviderINI writes it from.
+    ''' </summary>
+    Private Sub ShowProvider(ByVal Section As String, ByVal FreqBox As TextBox, ByVal SRBox As TextBox, ByVal PolBox As ComboBox, _
+                             ByVal FecBox As ComboBox, ByVal PositionBox As ComboBox, ByVal OptionBox As ComboBox, _
+                             ByVal BandBox As ComboBox, ByVal DiSEqCPolBox As ComboBox, ByVal Pids As ListBox, ByVal ListSide As Integer)
         Try
             ' Each setting is read from ProvINI under the provider's name. If any read throws, the
             ' empty Catch leaves every later field with its previous value.
-            Freq.Text = ProvINI.GetValue(Provider.Text, "freq", "").Trim : SR.Text = ProvINI.GetValue(Provider.Text, "sr", "").Trim
-            Dim Tmp As String = ProvINI.GetValue(Provider.Text, "pol", "").Trim
+            FreqBox.Text = ProvINI.GetValue(Section, "freq", "").Trim : SRBox.Text = ProvINI.GetValue(Section, "sr", "").Trim
+            Dim Tmp As String = ProvINI.GetValue(Section, "pol", "").Trim
             ' V, v or 1 map to index 0; H, h or 0 map to index 1; anything else clears the choice.
             If Tmp = "V" OrElse Tmp = "v" OrElse Tmp = "1" Then
-                Pol.SelectedIndex = 0
+                PolBox.SelectedIndex = 0
             ElseIf Tmp = "H" OrElse Tmp = "h" OrElse Tmp = "0" Then
-                Pol.SelectedIndex = 1
+                PolBox.SelectedIndex = 1
             Else
-                Pol.SelectedIndex = -1
+                PolBox.SelectedIndex = -1
             End If
-            Tmp = ProvINI.GetValue(Provider.Text, "fec", "").Trim
+            Tmp = ProvINI.GetValue(Section, "fec", "").Trim
             If Tmp = "A" OrElse Tmp = "a" OrElse Tmp = "0" Then
-                Fec.Text = "Auto"
+                FecBox.Text = "Auto"
             ElseIf Tmp >= "1" AndAlso Tmp <= "7/8" Then
-                Fec.Text = ProvINI.GetValue(Provider.Text, "fec", "").Trim
+                FecBox.Text = ProvINI.GetValue(Section, "fec", "").Trim
             Else
-                Fec.SelectedIndex = -1
+                FecBox.SelectedIndex = -1
             End If
 
-            Tmp = ProvINI.GetValue(Provider.Text, "diseqc_position", "").Trim
+            Tmp = ProvINI.GetValue(Section, "diseqc_position", "").Trim
             ' The DiSEqC values must match exactly, including case; anything else clears the box.
-            ' Each SelectedIndex set here also raises that box's SelectedIndexChanged handler,
-            ' which updates the matching DiSEqC_ field.
+            ' On the Transponder page each SelectedIndex set here also raises that box's
+            ' SelectedIndexChanged handler, which updates the matching DiSEqC_ field.
             If Tmp = "POSITION_A" Then
-                Diseqc_Position.SelectedIndex = 0
+                PositionBox.SelectedIndex = 0
             ElseIf Tmp = "POSITION_B" Then
-                Diseqc_Position.SelectedIndex = 1
+                PositionBox.SelectedIndex = 1
             Else
-                Diseqc_Position.SelectedIndex = -1
+                PositionBox.SelectedIndex = -1
             End If
-            Tmp = ProvINI.GetValue(Provider.Text, "diseqc_option", "").Trim
+            Tmp = ProvINI.GetValue(Section, "diseqc_option", "").Trim
             If Tmp = "OPTION_A" Then
-                Diseqc_Option.SelectedIndex = 0
+                OptionBox.SelectedIndex = 0
             ElseIf Tmp = "OPTION_B" Then
-                Diseqc_Option.SelectedIndex = 1
+                OptionBox.SelectedIndex = 1
             Else
-                Diseqc_Option.SelectedIndex = -1
+                OptionBox.SelectedIndex = -1
             End If
-            Tmp = ProvINI.GetValue(Provider.Text, "diseqc_band", "").Trim
+            Tmp = ProvINI.GetValue(Section, "diseqc_band", "").Trim
             If Tmp = "LOW_BAND" Then
-                Diseqc_Band.SelectedIndex = 0
+                BandBox.SelectedIndex = 0
             ElseIf Tmp = "HIGH_BAND" Then
-                Diseqc_Band.SelectedIndex = 1
+                BandBox.SelectedIndex = 1
             Else
-                Diseqc_Band.SelectedIndex = -1
+                BandBox.SelectedIndex = -1
             End If
-            Tmp = ProvINI.GetValue(Provider.Text, "diseqc_pol", "").Trim
+            Tmp = ProvINI.GetValue(Section, "diseqc_pol", "").Trim
             If Tmp = "VERTICAL" Then
-                Diseqc_Pol.SelectedIndex = 0
+                DiSEqCPolBox.SelectedIndex = 0
             ElseIf Tmp = "HORIZONTAL" Then
-                Diseqc_Pol.SelectedIndex = 1
+                DiSEqCPolBox.SelectedIndex = 1
             Else
-                Diseqc_Pol.SelectedIndex = -1
+                DiSEqCPolBox.SelectedIndex = -1
             End If
-            ListPid.Items.Clear()
+            Pids.Items.Clear()
             ' When GetList returns Nothing, the list is left empty.
-            List = GetList(ProvINI.GetValue(Provider.Text, "pids", ""))
-            If List IsNot Nothing Then ListPid.Items.AddRange(List)
-            ListPidChanged(1)
+            List = GetList(ProvINI.GetValue(Section, "pids", ""))
+            If List IsNot Nothing Then Pids.Items.AddRange(List)
+            ListPidChanged(ListSide)
         Catch ex As Exception : End Try
     End Sub
 
     ''' <summary>
-    ''' Fills the Provider page from the provider.ini section named AddProvider.Text, mapping each
-    ''' value back to the index that SetProviderINI writes it from.
+    ''' Fills the Provider page from the provider.ini section named AddProvider.Text.
     ''' </summary>
     Private Sub GetProviderINI()
-        Try
-            Prov_Freq.Text = ProvINI.GetValue(AddProvider.Text, "freq", "").Trim : Prov_SR.Text = ProvINI.GetValue(AddProvider.Text, "sr", "").Trim
-            Dim Tmp As String = ProvINI.GetValue(AddProvider.Text, "pol", "").Trim
-            If Tmp = "V" OrElse Tmp = "v" OrElse Tmp = "1" Then
-                Prov_Pol.SelectedIndex = 0
-            ElseIf Tmp = "H" OrElse Tmp = "h" OrElse Tmp = "0" Then
-                Prov_Pol.SelectedIndex = 1
-            Else
-                Prov_Pol.SelectedIndex = -1
-            End If
-            Tmp = ProvINI.GetValue(AddProvider.Text, "fec", "").Trim
-            If Tmp = "A" OrElse Tmp = "a" OrElse Tmp = "0" Then
-                Prov_FEC.Text = "Auto"
-            ElseIf Tmp >= "1" AndAlso Tmp <= "7/8" Then
-                Prov_FEC.Text = Tmp
-            Else
-                Prov_FEC.SelectedIndex = -1
-            End If
-            ' The names are those that SetProviderINI writes for index 0 and 1; any other value
-            ' clears the box.
-            Prov_Diseqc_Position.SelectedIndex = Array.IndexOf(New String() {"POSITION_A", "POSITION_B"}, ProvINI.GetValue(AddProvider.Text, "diseqc_position", "").Trim)
-            Prov_Diseqc_Option.SelectedIndex = Array.IndexOf(New String() {"OPTION_A", "OPTION_B"}, ProvINI.GetValue(AddProvider.Text, "diseqc_option", "").Trim)
-            Prov_Diseqc_Band.SelectedIndex = Array.IndexOf(New String() {"LOW_BAND", "HIGH_BAND"}, ProvINI.GetValue(AddProvider.Text, "diseqc_band", "").Trim)
-            Prov_Diseqc_Pol.SelectedIndex = Array.IndexOf(New String() {"VERTICAL", "HORIZONTAL"}, ProvINI.GetValue(AddProvider.Text, "diseqc_pol", "").Trim)
-            Prov_ListPid.Items.Clear()
-            List = GetList(ProvINI.GetValue(AddProvider.Text, "pids", ""))
-            If List IsNot Nothing Then Prov_ListPid.Items.AddRange(List)
-            ListPidChanged(0)
-        Catch ex As Exception : End Try
+        ShowProvider(AddProvider.Text, Prov_Freq, Prov_SR, Prov_Pol, Prov_FEC, Prov_Diseqc_Position, Prov_Diseqc_Option, Prov_Diseqc_Band, _
+                     Prov_Diseqc_Pol, Prov_ListPid, 0)
     End Sub
 
     ''' <summary>
