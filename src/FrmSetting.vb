@@ -25,6 +25,8 @@ Public Class FrmSetting
             Exit Sub
         End If
 
+        ' As Browser stores it, the path ends with a backslash.
+        Variables.SylaTro_Path = If(txt_SylaTroPath.Text.EndsWith("\"), txt_SylaTroPath.Text, txt_SylaTroPath.Text & "\")
         ' A modal dialog closes when its result is set, and FrmMain takes OK as the new folder.
         Me.DialogResult = Windows.Forms.DialogResult.OK
 

@@ -3,9 +3,8 @@ Public Class SettingTests
         Dim Setting As FrmSetting = CType(Field(Main, "FrmSetting"), FrmSetting)
         AddHandler Setting.VisibleChanged, Sub()
                                                If Not Setting.Visible Then Exit Sub
-                                               ' As Browser leaves them.
+                                               ' Typed into the box, as a user does.
                                                Setting.txt_SylaTroPath.Text = Folder.TrimEnd("\"c)
-                                               Variables.SylaTro_Path = Folder
                                                Setting.BeginInvoke(New Action(Sub()
                                                                                   Setting.Btn_Ok.PerformClick()
                                                                                   If Setting.Visible Then Setting.Close()
