@@ -281,9 +281,8 @@ Partial Public Class FrmRegex
             Pic_Color.BackColor = ColorTranslator.FromHtml("#" & Text_Color.Text)
 
             Text_Content.Text = Item.Content()
-            Text_Ext.Text = Item.Ext()
-            ' Check_Block is set after Text_Ext and before Text_GExt and Check_GAll. Its handler
-            ' runs Change, which clears those boxes for a blocked rule, so the later assignments
+            ' Check_Block is set before Text_Ext, Text_GExt and Check_GAll. Its handler runs
+            ' Change, which clears those boxes for a blocked rule, so the later assignments
             ' bring back the item's own values. "= Nothing" is also true for "", so an empty Block
             ' counts as allowed.
             If Item.Block() = Nothing Then
@@ -291,6 +290,7 @@ Partial Public Class FrmRegex
             Else
                 Check_Block.Checked = True
             End If
+            Text_Ext.Text = Item.Ext()
             Text_GExt.Text = Item.GExt()
 
             sGAll = Item.GAll()

@@ -93,7 +93,10 @@ Public Class RegexTests
         WhileShown(Form, Sub()
                              Loaded(Form, 3)
                              OpenEdit(Form)
+                             ' An allowed rule right after a blocked one shows its own extension.
+                             Form.List_Regex.SelectedIndex = 2
                              Form.List_Regex.SelectedIndex = 0
+                             Assert.Equal("doc", Form.Text_Ext.Text)
                              Form.Btn_Edit.PerformClick()
                              Form.Text_Content.Text = "application/vnd.ms-word"
                              Form.BtnYes.PerformClick()
