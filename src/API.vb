@@ -5,7 +5,7 @@ Module API
     Public Const MFT_SEPARATOR = &H800
 
     '-共用函數
-    Public Declare Function MsgBeep Lib "user32.dll" Alias "MessageBeep" (ByVal Beep As Long) As Long
+    Public Declare Function MsgBeep Lib "user32.dll" Alias "MessageBeep" (ByVal Beep As Integer) As Integer
     ''' <summary>
     ''' bRevert False returns the current system menu for changes instead of restoring the default
     ''' one.

@@ -75,7 +75,10 @@ Public Class ClassINI
     End Function
     'Función para obtener todos los valores de una sección.
     Public Sub GetValues(ByVal Section As String, ByRef Values As Array)
-        Values = GetString(Section, Nothing, Nothing).Split("="c)
+        ' With no key, the API returns the section's key names separated by null characters; each
+        ' name is then replaced by its value.
+        Values = GetString(Section, Nothing, Nothing).Split(ControlChars.NullChar)
+        For i As Integer = 0 To Values.Length - 1 : Values(i) = GetValue(Section, Values(i)) : Next
     End Sub
     'Función para obtener todas las secciones de archivo.
     Public Function GetSections(ByRef Sections As Array)
@@ -110,7 +113,9 @@ Public Class ClassINI
                                          Buffer_Len, _
                                          INI_Filename)
         ' Only trailing nulls are trimmed; nulls inside list results stay as separators.
-        Return System.Text.Encoding.GetEncoding(1252).GetString(Buffer, _
+        ' The A entry points use the system's ANSI code page (UTF-8 under Mono), so the bytes are
+        ' read back in it.
+        Return System.Text.Encoding.Default.GetString(Buffer, _
                                                                 0, RetVal).TrimEnd(ControlChars.NullChar)
     End Function
 End Class

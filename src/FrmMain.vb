@@ -67,13 +67,15 @@ Public Class FrmMain
             PathRules = FilePath("rules.txt", False)
             PathProvider = FilePath("provider.ini", False)
         Else
+            ' Setting opens once, and only while its box is empty.
+            Dim Result As DialogResult = Windows.Forms.DialogResult.OK
             If Me.FrmSetting.txt_SylaTroPath.Text = "" Then
-                Me.FrmSetting.ShowDialog()
+                Result = Me.FrmSetting.ShowDialog()
             End If
             ' The file names are appended directly, so SylaTro_Path must end with a separator, as
             ' in "C:\SylaTro\" & "sylatro.ini". If the dialog is not closed with OK, all four paths
             ' are left as Nothing.
-            If Me.FrmSetting.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            If Result = Windows.Forms.DialogResult.OK Then
                 PathINI = SylaTro_Path & "sylatro.ini"
                 PathRegex = SylaTro_Path & "regex.txt"
                 PathRules = SylaTro_Path & "rules.txt"
@@ -100,9 +102,9 @@ Public Class FrmMain
     Private Sub BtnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnCancel.Click
         Try
             File.Delete(TempFile)
-            Application.Exit()
         Catch
         End Try
+        Application.Exit()
 
     End Sub
 

@@ -8,9 +8,9 @@ Partial Public Class FrmRegex
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Reads the rule file line by line and adds one list entry per rule line. It runs on a worker
-    ''' thread started from FrmRegex_Load, after the form is already shown. It writes the shared
-    ''' fields sColor to sBLOCK and clears them when it is done.
+    ''' Reads the rule file line by line and adds one list entry per rule line. It runs on the form's
+    ''' own thread, queued from FrmRegex_Load after the form is already shown, so no handler runs
+    ''' while it writes the shared fields sColor to sBLOCK; it clears them when it is done.
     ''' </summary>
     Sub Load_Reg()
         ' In Visual Basic a Nothing string compares equal to "", so an empty path also skips
@@ -21,17 +21,17 @@ Partial Public Class FrmRegex
         Do While Not line Is Nothing
             ' Only lines whose trimmed text begins with two to seven characters from the colour
             ' class become rules; every other line, such as a blank line, is passed over.
-            If Not GetRegex("^([a-f0-9A-f]{2,7})", line.Trim) = Nothing Then
+            If Not GetRegex("^([a-f0-9A-F]{2,7})", line.Trim) = Nothing Then
                 line = line.Trim.Replace("  ", " ")
                 line = line.Trim.Replace("   ", " ")
                 line = line.Trim.Replace(vbTab, " ")
                 line = line.Trim.Replace(vbTab & vbTab, " ")
                 line = line.Trim.Replace(vbTab & vbTab & vbTab, " ")
-                sColor = GetRegex("^([a-f0-9A-f]{2,7})", line.Trim)
+                sColor = GetRegex("^([a-f0-9A-F]{2,7})", line.Trim)
                 sType = GetRegex("([bt])", line.Trim)
                 ' The type letter is the b or t that follows the colour and its whitespace. b maps
                 ' to Begin, t maps to Mime, and anything else leaves the type empty.
-                Dim _Type As String = GetRegex("(?<=[a-f0-9A-f]+\s+)[bt]", line.Trim)
+                Dim _Type As String = GetRegex("(?<=[a-f0-9A-F]+\s+)[bt]", line.Trim)
                 If _Type = "b" Then
                     sType = "Begin"
                 ElseIf _Type = "t" Then
@@ -42,16 +42,16 @@ Partial Public Class FrmRegex
                 ' "application/msword", the extension is "doc" and the group is "Documents". The
                 ' pattern is taken lazily up to the next whitespace, so it cannot itself contain a
                 ' space.
-                sContent = GetRegex("(?<=[bt]\.*\s).*?(?=\s)", line.Trim).Trim
+                sContent = GetRegex("(?<=\s[bt]\.*\s).*?(?=\s)", line.Trim).Trim
 
-                sExt = GetRegex("(?<=[bt]\.*\s.*\s)[^;|(BLOCK)]*", line.Trim).Trim
-                sGExt = GetRegex("(?<=\s.*;).*[^;ALL$|$]", line.Trim).Trim
+                sExt = GetRegex("(?<=\s[bt]\.*\s.*\s)(?!\s*BLOCK)[^;|]*", line.Trim).Trim
+                sGExt = GetRegex("(?<=\s[^;]*;)(?!ALL$)[^;]*", line.Trim).Trim
                 ' ALL counts only when a ';' or '|' comes before it, which is the form SaveRegex
                 ' writes.
                 sGAll = GetRegex("(?<=\s.*[;|])(ALL)", line.Trim).Trim
                 ' A BLOCK rule chooses the blocked icon, while every other rule gets the allow
                 ' icon.
-                sBLOCK = GetRegex("(?<=[bt]\.*\s.*\s)(BLOCK)", line.Trim).Trim
+                sBLOCK = GetRegex("(?<=\s[bt]\.*\s.*\s)(BLOCK)", line.Trim).Trim
                 '---------------------------------------------
                 If sBLOCK.Length > 0 Then
                     Image = CType(Me.Res.GetObject("Blocked.Image"), System.Drawing.Image)
@@ -84,15 +84,14 @@ Partial Public Class FrmRegex
     Private Sub FrmRegex_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         List_Regex.ItemHeight = 15
         List_Regex.Items.Clear()
-        ' The form is shown before the loading thread starts, so the Load handler returns without
-        ' waiting for the file.
+        ' The form is shown before loading starts, and loading is queued on the form's thread, so
+        ' the Load handler returns without waiting for the file.
         Me.Show()
         ' Minimum and maximum share the height 440, so the window can only be resized in width,
         ' between 408 and 700.
         Me.MinimumSize = New Size(408, 440)
         Me.MaximumSize = New Size(700, 440)
-        Dim thr As New Threading.Thread(AddressOf Load_Reg)
-        thr.Start()
+        Me.BeginInvoke(New MethodInvoker(AddressOf Load_Reg))
     End Sub
 #Region "Save regex.txt file"
 
@@ -276,9 +275,9 @@ Partial Public Class FrmRegex
                     Radio_M.Checked = False
             End Select
             Text_Color.Text = Item.Color()
-            ' A colour that FromHtml rejects throws here, and the Catch skips filling the
-            ' remaining fields.
-            Pic_Color.BackColor = ColorTranslator.FromHtml("#" & Text_Color.Text)
+            ' A colour that FromHtml rejects leaves the swatch as it is; the other fields are still
+            ' filled.
+            Try : Pic_Color.BackColor = ColorTranslator.FromHtml("#" & Text_Color.Text) : Catch : End Try
 
             Text_Content.Text = Item.Content()
             ' Check_Block is set before Text_Ext, Text_GExt and Check_GAll. Its handler runs
@@ -315,7 +314,7 @@ Partial Public Class FrmRegex
             If Text_Color.TextLength <= 7 And Text_Color.TextLength > 0 Then
                 ' Assigning Text_Color.Text raises TextChanged when the value differs, which calls
                 ' Change again.
-                Text_Color.Text = GetRegex("([a-f0-9A-f]{0,6})", Text_Color.Text)
+                Text_Color.Text = GetRegex("([a-f0-9A-F]{0,6})", Text_Color.Text)
                 Pic_Color.BackColor = ColorTranslator.FromHtml("#" & Text_Color.Text)
             Else
                 Pic_Color.BackColor = System.Drawing.Color.FromKnownColor(KnownColor.Control)
@@ -323,6 +322,7 @@ Partial Public Class FrmRegex
             End If
         Catch ex As Exception
         End Try
+        sType = ""
         If Radio_B.Checked Then sType = "Begin"
         If Radio_M.Checked Then sType = "Mime"
         sColor = Text_Color.Text
@@ -355,8 +355,9 @@ Partial Public Class FrmRegex
         BtnYes.Enabled = False
         BtnNo.Enabled = False
         Btn_Add.Enabled = True
-        Btn_Edit.Enabled = True
-        Btn_Del.Enabled = True
+        ' Edit and Delete need a selected rule, as in List_Regex_SelectedIndexChanged.
+        Btn_Edit.Enabled = List_Regex.SelectedIndex >= 0
+        Btn_Del.Enabled = List_Regex.SelectedIndex >= 0
 
         Text_Color.Enabled = False
         Text_Content.Enabled = False
@@ -398,9 +399,9 @@ Partial Public Class FrmRegex
         Change()
     End Sub
     Private Sub Text_Color_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Text_Color.KeyPress
-        ' Only hexadecimal digits typed on the keyboard reach the colour box. Any other key is
-        ' swallowed.
-        If InStr("abcdefABCDEF0123456789", e.KeyChar) = 0 Then
+        ' Only hexadecimal digits and Backspace typed on the keyboard reach the colour box. Any
+        ' other key is swallowed.
+        If InStr("abcdefABCDEF0123456789" & vbBack, e.KeyChar) = 0 Then
             e.Handled = True
         End If
     End Sub
@@ -579,7 +580,7 @@ Partial Public Class FrmRegex
     End Sub
 
     Private Sub Menu_Regex_2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Menu_Regex_2.Click
-        Text_Content.Text += "^"
+        Text_Content.Text += "$"
     End Sub
 
     Private Sub Menu_Regex_3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Menu_Regex_3.Click

@@ -79,6 +79,7 @@ Partial Public Class FrmRegex
         B = New LinearGradientBrush(New Point(0, 0), New Point(0, C.Height + Plus), _
                                     ColorTop, ColorBottom)
         G.FillRectangle(B, 0, 0, W, C.Height)
+        B.Dispose()
     End Sub
 
     Private Sub Panel_Splitter_Paint(ByVal sender As Object, ByVal e As _
@@ -120,11 +121,11 @@ Partial Public Class FrmRegex
             Panel_Edit.Visible = True
             Splitter.Image = Res.GetObject("Spl_Down_N.Image")
 
-            ' Setting index 0 and then back forces SelectedIndexChanged, so the edit controls
-            ' reload.
+            ' Clearing the selection and then setting it back forces SelectedIndexChanged, so the
+            ' edit controls reload.
             If Not List_Regex.SelectedIndex = -1 Then   ' Atualiza os dados da Edição...
                 I = List_Regex.SelectedIndex
-                List_Regex.SelectedIndex = 0
+                List_Regex.SelectedIndex = -1
                 List_Regex.SelectedIndex = I
             End If
         Else

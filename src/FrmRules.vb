@@ -85,6 +85,7 @@ Public Class FrmRules
         ' pixels of the blend.
         lgbTitle = New Drawing2D.LinearGradientBrush(New Point(0, 0), New Point(0, C.Height + Plus), ColorTop, ColorBottom)
         G.FillRectangle(lgbTitle, 0, 0, W, C.Height)
+        lgbTitle.Dispose()
     End Sub
 
     Private Sub Load_Rules()
@@ -117,8 +118,10 @@ Public Class FrmRules
             If GetRegex("(?<=(^.*[mMsS]\t+.*\t+))[\+\-](?=.*)", View).Trim.Trim(CChar(vbTab)) = "+" Then State = 1 Else State = 0
             sMin = GetRegex("(?<=(^.*[\+\-].*\[)).*?(?=[\-|\]])", View).Trim.Trim(CChar(vbTab))
             sMax = GetRegex("(?<=(^.*[\+\-].*\[.*-)).*?(?=\])", View).Trim.Trim(CChar(vbTab))
-            sFilter = GetRegex("(?<=(^.*[\+\-])).*(?=.*\[)", View).Trim.Trim(CChar(vbTab))
-            sBlock = GetRegex("(?<=(^.*[\+\-].*\].*\t+)).*(?=$)", View).Trim.Trim(CChar(vbTab))
+            ' Save writes no brackets when both sizes are empty: then the filter is all that follows
+            ' "+", and a blocked pattern follows "+" and a tab.
+            sFilter = GetRegex("(?<=(^.*[\+\-])).*(?=.*\[)|(?<=\+)[^\t]+$", View).Trim.Trim(CChar(vbTab))
+            sBlock = GetRegex("(?<=(^.*[\+\-].*\].*\t+)).*(?=$)|(?<=\+\t+).*$", View).Trim.Trim(CChar(vbTab))
             ' Save writes blocked patterns as " -pattern", so the leading "-" is dropped here.
             If sBlock.StartsWith("-") Then sBlock = sBlock.Remove(0, 1)
             sView = sFrom & vbTab & sIP & vbTab & sMin & vbTab & sMax & vbTab & sFilter & vbTab & vbTab & sBlock
@@ -174,7 +177,7 @@ Public Class FrmRules
                 If return_V.Length > 8 Then
                     ' Second pass takes the text before ";" on lines shaped as a hex field, "b" or
                     ' "t", one token, then text.
-                    return_V = GetRegex("(?<=^([0-9a-fA-f]+)\s+([bt])\s+(\S+)\s+)[^\t].*?(?=;.*$)".Trim, return_V)
+                    return_V = GetRegex("(?<=^([0-9a-fA-F]+)\s+([bt])\s+(\S+)\s+)[^\t].*?(?=;.*$)".Trim, return_V)
                     ' FindString ignores case and matches prefixes, so an entry is also skipped
                     ' when it begins like one already listed.
                     If Not return_V = vbNullString And Combo_Filter.FindString(return_V.Trim) = -1 Then _
@@ -252,32 +255,33 @@ Public Class FrmRules
 #Region " Menu "
 
     Private Sub Menu_Past_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Menu_Past.Click
-        Clipboard.GetDataObject() : Me.Text_Min.Paste()
+        Clipboard.GetDataObject() : CType(Menu_Add.SourceControl, TextBox).Paste()
     End Sub
 
     Private Sub Menu_Undo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Menu_Undo.Click
-        Me.Text_Min.Undo()
+        CType(Menu_Add.SourceControl, TextBox).Undo()
     End Sub
 
     Private Sub Menu_0_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Menu_0.Click
-        ' This replaces whatever the user had on the clipboard with the inserted character.
-        Clipboard.SetDataObject("K") : Me.Text_Min.Paste()
+        ' This replaces whatever the user had on the clipboard with the inserted character, which
+        ' goes to the size box, Min or Max, whose right click opened the menu.
+        Clipboard.SetDataObject("K") : CType(Menu_Add.SourceControl, TextBox).Paste()
     End Sub
 
     Private Sub Menu_1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Menu_1.Click
-        Clipboard.SetDataObject("M") : Me.Text_Min.Paste()
+        Clipboard.SetDataObject("M") : CType(Menu_Add.SourceControl, TextBox).Paste()
     End Sub
 
     Private Sub Menu_2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Menu_2.Click
-        Clipboard.SetDataObject("G") : Me.Text_Min.Paste()
+        Clipboard.SetDataObject("G") : CType(Menu_Add.SourceControl, TextBox).Paste()
     End Sub
 
     Private Sub Menu_3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Menu_3.Click
-        Clipboard.SetDataObject("+") : Me.Text_Min.Paste()
+        Clipboard.SetDataObject("+") : CType(Menu_Add.SourceControl, TextBox).Paste()
     End Sub
 
     Private Sub Menu_4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Menu_4.Click
-        Clipboard.SetDataObject("-") : Me.Text_Min.Paste()
+        Clipboard.SetDataObject("-") : CType(Menu_Add.SourceControl, TextBox).Paste()
     End Sub
 
 #End Region
@@ -350,12 +354,12 @@ Public Class FrmRules
 
     Private Sub Text_Max_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Text_Max.KeyPress
         ' Only digits, "." and the size letters b, k, m, g in either case are accepted from the
-        ' keyboard.
-        If InStr(Digit & CharSize, e.KeyChar) = 0 Then e.Handled = 1
+        ' keyboard, with Backspace.
+        If InStr(Digit & CharSize & vbBack, e.KeyChar) = 0 Then e.Handled = 1
     End Sub
 
     Private Sub Text_Min_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Text_Min.KeyPress
-        If InStr(Digit & CharSize, e.KeyChar) = 0 Then e.Handled = 1
+        If InStr(Digit & CharSize & vbBack, e.KeyChar) = 0 Then e.Handled = 1
     End Sub
 
     Private Sub List_Rules_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles List_Rules.SelectedIndexChanged
@@ -557,10 +561,11 @@ Public Class FrmRules
 
     Private Sub Save()
         Dim GetText As String
+        Dim ToText As StreamWriter = Nothing
         Try
-            ' CreateText replaces the whole rules file with the current list. Any exception is
-            ' swallowed, so a failed save shows nothing to the user.
-            Dim ToText As StreamWriter = File.CreateText(PathRules)
+            ' CreateText replaces the whole rules file with the current list. A failed save shows
+            ' its message and closes the file.
+            ToText = File.CreateText(PathRules)
             Dim Get_Filter As GetList
             Dim GetNetFilter As String
             Dim GetFilterMS As String
@@ -600,6 +605,8 @@ Public Class FrmRules
             ToText.Close()
             GetFilterMS = Nothing : GetText = Nothing : GetNetFilter = Nothing : Get_Filter = Nothing : ToText = Nothing
         Catch ex As Exception
+            If ToText IsNot Nothing Then ToText.Close()
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Error")
         End Try
     End Sub
 

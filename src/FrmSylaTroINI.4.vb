@@ -2163,7 +2163,7 @@ Partial Public Class FrmSylaTroINI
         'incomplete
         '
         Me.incomplete.Location = New System.Drawing.Point(72, 112)
-        Me.incomplete.MaxLength = 5
+        Me.incomplete.MaxLength = 260
         Me.incomplete.Name = "incomplete"
         Me.incomplete.Size = New System.Drawing.Size(176, 20)
         Me.incomplete.TabIndex = 10
@@ -2184,7 +2184,7 @@ Partial Public Class FrmSylaTroINI
         '
         Me.ok.ImeMode = System.Windows.Forms.ImeMode.On
         Me.ok.Location = New System.Drawing.Point(72, 80)
-        Me.ok.MaxLength = 5
+        Me.ok.MaxLength = 260
         Me.ok.Name = "ok"
         Me.ok.Size = New System.Drawing.Size(176, 20)
         Me.ok.TabIndex = 8
@@ -2204,7 +2204,7 @@ Partial Public Class FrmSylaTroINI
         'temp
         '
         Me.temp.Location = New System.Drawing.Point(72, 48)
-        Me.temp.MaxLength = 5
+        Me.temp.MaxLength = 260
         Me.temp.Name = "temp"
         Me.temp.Size = New System.Drawing.Size(176, 20)
         Me.temp.TabIndex = 6

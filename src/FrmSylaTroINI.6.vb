@@ -87,16 +87,17 @@ Partial Public Class FrmSylaTroINI
             If Not NoError Then Exit Sub
             Dim FreadTMP As System.IO.StreamReader = New System.IO.StreamReader(TempFile)
             ' The first 6 characters of the temp text are dropped before copying. Text shorter
-            ' than 6 characters makes Remove throw, and the empty Catch then skips the write
-            ' without a message.
-            Dim TextTMP As String = FreadTMP.ReadToEnd.Remove(0, 6).Trim
+            ' than 6 characters makes Remove throw, and the Catch then shows why nothing was
+            ' written.
+            Dim TextTMP As String = FreadTMP.ReadToEnd
             FreadTMP.Close()
+            TextTMP = TextTMP.Remove(0, 6).Trim
             ' StreamWriter with a path overwrites PathINI rather than appending.
             Dim FwriteINI As New System.IO.StreamWriter(PathINI)
             FwriteINI.WriteLine(TextTMP)
             FwriteINI.Close()
             FreadTMP = Nothing : FwriteINI = Nothing : TextTMP = Nothing
-        Catch ex As Exception : End Try
+        Catch ex As Exception : MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Error") : End Try
     End Sub
 
 #End Region
@@ -486,21 +487,18 @@ Partial Public Class FrmSylaTroINI
 
     Private Sub Btn_temp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_temp.Click
         FolderDialog.Description = "Select SylaTro Temp Folder"
-        FolderDialog.ShowDialog()
-        ' An empty SelectedPath leaves the folder box unchanged.
-        If Not FolderDialog.SelectedPath = vbNullString Then temp.Text = FolderDialog.SelectedPath
+        ' Cancel, or an empty SelectedPath, leaves the folder box unchanged.
+        If FolderDialog.ShowDialog() = Windows.Forms.DialogResult.OK AndAlso Not FolderDialog.SelectedPath = vbNullString Then temp.Text = FolderDialog.SelectedPath
     End Sub
 
     Private Sub Btn_out_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_out.Click
         FolderDialog.Description = "Select SylaTro Out Folder"
-        FolderDialog.ShowDialog()
-        If Not FolderDialog.SelectedPath = vbNullString Then ok.Text = FolderDialog.SelectedPath
+        If FolderDialog.ShowDialog() = Windows.Forms.DialogResult.OK AndAlso Not FolderDialog.SelectedPath = vbNullString Then ok.Text = FolderDialog.SelectedPath
     End Sub
 
     Private Sub Btn_incomplete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_incomplete.Click
         FolderDialog.Description = "Select SylaTro InComplete Folder"
-        FolderDialog.ShowDialog()
-        If Not FolderDialog.SelectedPath = vbNullString Then incomplete.Text = FolderDialog.SelectedPath
+        If FolderDialog.ShowDialog() = Windows.Forms.DialogResult.OK AndAlso Not FolderDialog.SelectedPath = vbNullString Then incomplete.Text = FolderDialog.SelectedPath
     End Sub
 
 #End Region

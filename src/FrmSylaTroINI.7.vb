@@ -284,7 +284,7 @@ Partial Public Class FrmSylaTroINI
         Info(10, "Enter New Font Name," & vbCrLf & "Key Name ( font )")
     End Sub
 
-    Private Sub font_size_Move(ByVal sender As Object, ByVal e As System.EventArgs) Handles font_size.Move
+    Private Sub font_size_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles font_size.MouseHover
         Info(10, "Enter New Font Size," & vbCrLf & "Key Name ( font_size )")
     End Sub
 

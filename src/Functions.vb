@@ -96,10 +96,10 @@ Module Functions
         ' Tries units from TB downwards and uses the first whose size fits; e.g. 1536 gives "1.50
         ' KB".
         Do While numIndex >= 0
-            If bytes >= 1024 ^ numIndex Then
+            If bytes >= 1024 ^ numIndex OrElse numIndex = 0 Then
                 Return SetDecimal(bytes / (1024 ^ numIndex)) & " " & arrUnits(numIndex)
             End If
-            ' A value below 1, including 0, matches no unit and the function returns Nothing.
+            ' A value below 1, including 0, is shown in Bytes.
             numIndex -= 1
         Loop
     End Function

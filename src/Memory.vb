@@ -4,12 +4,13 @@ Module Memory
     Structure MEMORYSTATUS
         Dim dwLength As Integer
         Dim dwMemoryLoad As Integer
-        Dim dwTotalPhys As Integer
-        Dim dwAvailPhys As Integer
-        Dim dwTotalPageFile As Integer
-        Dim dwAvailPageFile As Integer
-        Dim dwTotalVirtual As Integer
-        Dim dwAvailVirtual As Integer
+        ' The sizes are SIZE_T: as wide as a pointer, and unsigned.
+        Dim dwTotalPhys As UIntPtr
+        Dim dwAvailPhys As UIntPtr
+        Dim dwTotalPageFile As UIntPtr
+        Dim dwAvailPageFile As UIntPtr
+        Dim dwTotalVirtual As UIntPtr
+        Dim dwAvailVirtual As UIntPtr
     End Structure
 
     Declare Sub GlobalMemoryStatus Lib "kernel32" (ByRef lpBuffer As MEMORYSTATUS)
@@ -20,16 +21,16 @@ Module Memory
 
     Function MemoryTotal() As String
         GlobalMemoryStatus(MemState)
-        Return FormatBytes(MemState.dwTotalPhys)
+        Return FormatBytes(MemState.dwTotalPhys.ToUInt64)
     End Function
     Function MemoryFree() As String
         GlobalMemoryStatus(MemState)
-        Return FormatBytes(MemState.dwAvailPhys)
+        Return FormatBytes(MemState.dwAvailPhys.ToUInt64)
     End Function
     Function MemoryUsed() As String
         GlobalMemoryStatus(MemState)
         ' Both sizes are cut to whole KB before subtracting, so the result is a multiple of 1024.
-        Return FormatBytes((MemState.dwTotalPhys \ 1024 - MemState.dwAvailPhys \ 1024) * 1024.0)
+        Return FormatBytes((MemState.dwTotalPhys.ToUInt64 \ 1024UL - MemState.dwAvailPhys.ToUInt64 \ 1024UL) * 1024.0)
     End Function
     Function MemoryLoad() As String
         GlobalMemoryStatus(MemState)

@@ -2,7 +2,7 @@
  * user32 can't be had: MessageBeep has no speaker to sound, and GetSystemMenu
  * and AppendMenuA have no window manager's menu to change. Each answers as the
  * real one does on success. */
-long MessageBeep(long type) { return 1; }
+int MessageBeep(unsigned type) { return 1; }
 
 int GetSystemMenu(int window, int revert) { return window; }
 

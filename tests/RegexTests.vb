@@ -1,7 +1,7 @@
 Imports System.IO
 
 Public Class RegexTests
-    ' Load_Reg reads regex.txt on a thread of its own.
+    ' Load_Reg reads regex.txt once the form is shown.
     Private Shared Sub Loaded(ByVal Form As FrmRegex, ByVal Count As Integer)
         Dim Until As Date = Now.AddSeconds(10)
         Do While Form.List_Regex.Items.Count < Count AndAlso Now < Until
@@ -18,13 +18,37 @@ Public Class RegexTests
         Assert.True(Form.Panel_Edit.Visible)
     End Sub
 
+    ' Notes the threads that ask the form for its images.
+    Private Class Threads
+        Inherits Resources.ResourceManager
+        Public Seen As New List(Of Integer)
+        Public Sub New()
+            MyBase.New("Editor_SylaTro.Resources", GetType(FrmRegex).Assembly)
+        End Sub
+        Public Overrides Function GetObject(ByVal Name As String) As Object
+            SyncLock Seen
+                Seen.Add(Threading.Thread.CurrentThread.ManagedThreadId)
+            End SyncLock
+            Return MyBase.GetObject(Name)
+        End Function
+    End Class
+
     <Fact>
     Public Sub ListShowsAndDrawsEachRuleAndItsFileLine()
-        Example()
+        Dim Dir As String = Example()
+        File.WriteAllText(Dir & "regex.txt", File.ReadAllText(Dir & "regex.txt").Replace("doc;Documents", "DOC;HTML"))
         Dim Form As New FrmRegex
+        Dim Asked As New Threads
+        GetType(FrmRegex).GetField("Res", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(Form, Asked)
         WhileShown(Form, Sub()
                              Loaded(Form, 3)
                              Assert.Equal(3, Form.List_Regex.Items.Count)
+                             ' The rules are loaded on the form's own thread.
+                             Assert.All(Asked.Seen, Sub(Id) Assert.Equal(Threading.Thread.CurrentThread.ManagedThreadId, Id))
+                             ' Upper-case letters, of BLOCK and ALL too, are read in an extension and a group.
+                             Form.List_Regex.SelectedIndex = 0
+                             Assert.Equal("DOC", Form.Text_Ext.Text)
+                             Assert.Equal("HTML", Form.Text_GExt.Text)
                              Form.List_Regex.SelectedIndex = 1
                              Assert.Equal("80C080", Form.Text_Color.Text)
                              Assert.True(Form.Radio_M.Checked)
@@ -65,6 +89,12 @@ Public Class RegexTests
         WhileShown(Form, Sub()
                              Loaded(Form, 3)
                              OpenEdit(Form)
+                             ' With no rule selected, No leaves nothing to delete.
+                             Form.Btn_Add.PerformClick()
+                             Form.BtnNo.PerformClick()
+                             Form.Btn_Del.PerformClick()
+                             Form.BtnYes.PerformClick()
+                             Assert.Equal(3, Form.List_Regex.Items.Count)
                              Form.Btn_Add.PerformClick()
                              Form.Radio_B.Checked = True
                              For Each Kind As MenuItem In New MenuItem() {Form.MenuMimeType, Form.MenuBegin}
@@ -93,6 +123,13 @@ Public Class RegexTests
         WhileShown(Form, Sub()
                              Loaded(Form, 3)
                              OpenEdit(Form)
+                             ' Opening the panel again shows the first rule once more, after Add and No cleared it.
+                             Form.List_Regex.SelectedIndex = 0
+                             Form.Btn_Add.PerformClick()
+                             Form.BtnNo.PerformClick()
+                             Invoke(Form, "Splitter_Click", Form.Splitter, EventArgs.Empty)
+                             OpenEdit(Form)
+                             Assert.Equal("application/msword", Form.Text_Content.Text)
                              ' An allowed rule right after a blocked one shows its own extension.
                              Form.List_Regex.SelectedIndex = 2
                              Form.List_Regex.SelectedIndex = 0

@@ -6,6 +6,15 @@ Public Class RulesTests
         Invoke(Form, "Splitter_Click", Form.Splitter, EventArgs.Empty)
     End Sub
 
+    ' Right-clicks Box and picks Item from the menu that opens there.
+    Private Shared Sub Pick(ByVal Form As FrmRules, ByVal Box As TextBox, ByVal Item As MenuItem)
+        Form.BeginInvoke(New Action(Sub()
+                                        Item.PerformClick()
+                                        Invoke(Form.Menu_Add, "Hide")
+                                    End Sub))
+        Invoke(Form, Box.Name & "_MouseDown", Box, New MouseEventArgs(MouseButtons.Right, 1, 2, 2, 0))
+    End Sub
+
     <Fact>
     Public Sub LoadsTheRulesAndTheFilterEntriesOfRegex()
         Example()
@@ -49,6 +58,16 @@ Public Class RulesTests
                              Form.Btn_Edit.PerformClick()
                              Form.Text_Max.Text = "6M"
                              Form.Btn_Yes.PerformClick()
+                             ' Rules with no sizes, a filter and a blocked pattern, load again.
+                             Form.List_Rules.SelectedIndex = 2
+                             Form.Btn_Edit.PerformClick()
+                             Form.Text_Min.Text = ""
+                             Form.Btn_Yes.PerformClick()
+                             Form.List_Rules.SelectedIndex = 1
+                             Form.Btn_Edit.PerformClick()
+                             Form.Text_Min.Text = ""
+                             Form.Text_Max.Text = ""
+                             Form.Btn_Yes.PerformClick()
 
                              Form.List_Rules.SelectedIndex = 3
                              Form.Btn_Del.PerformClick()
@@ -58,7 +77,7 @@ Public Class RulesTests
                              Shown.AddRange(Form.List_Rules.Items.Cast(Of Object).Select(Function(Rule) Rule.ToString))
                              Form.Btn_Apply.PerformClick()
                          End Sub)
-        Assert.Equal(New String() {"s 127.0.0.30 +doc[2K-8M]", "s 127.0.0.10 +Documents[1K-6M]", "m 00:11:22:33:44:55 +[10K-] -jpg"}, _
+        Assert.Equal(New String() {"s 127.0.0.30 +doc[2K-8M]", "s 127.0.0.10 +Documents", "m 00:11:22:33:44:55 + -jpg"}, _
                      File.ReadAllLines(Dir & "rules.txt"))
         WhileShown(Form, Sub() Assert.Equal(Shown, Form.List_Rules.Items.Cast(Of Object).Select(Function(Rule) Rule.ToString)))
     End Sub
@@ -75,6 +94,9 @@ Public Class RulesTests
                              Assert.True(Form.Btn_Yes.Enabled)
                              Assert.False(Form.List_Rules.Enabled)
                              Assert.Equal(3, Form.List_Rules.Items.Count)
+                             ' A file that can't be written is told.
+                             Variables.PathRules = Folder() & "missing\rules.txt"
+                             Assert.Equal(New String() {"Error"}, Answering(Sub() Form.Btn_Apply.PerformClick()))
                          End Sub)
     End Sub
 
@@ -93,7 +115,13 @@ Public Class RulesTests
                              Assert.False(Key.Handled)
                              Form.Text_Min.Text = "12"
                              Form.Text_Min.SelectionStart = 2
-                             Form.Menu_1.PerformClick()
+                             Pick(Form, Form.Text_Min, Form.Menu_1)
+                             Assert.Equal("12M", Form.Text_Min.Text)
+                             ' The menu of the Max box writes into Max.
+                             Form.Text_Max.Text = "3"
+                             Form.Text_Max.SelectionStart = 1
+                             Pick(Form, Form.Text_Max, Form.Menu_2)
+                             Assert.Equal("3G", Form.Text_Max.Text)
                              Assert.Equal("12M", Form.Text_Min.Text)
                              Form.Btn_No.PerformClick()
                              Split(Form)

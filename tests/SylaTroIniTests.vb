@@ -15,9 +15,11 @@ Public Class SylaTroIniTests
 
     <Fact>
     Public Sub LoadFillsEveryPageFromTheFiles()
-        Example()
+        Dim Dir As String = Example()
+        File.WriteAllText(Dir & "sylatro.ini", File.ReadAllText(Dir & "sylatro.ini").Replace("SylaTro\temp", "SylaTro\Données"))
         Dim Form As New FrmSylaTroINI
         WhileShown(Form, Sub()
+                             Assert.Equal("C:\SylaTro\Données", Form.temp.Text)
                              Assert.Equal("C:\SylaTro\streamreader.dll", Form.streamreader.Text)
                              Assert.Equal("512K", Form.incomplete_min_size.Text)
                              Assert.Equal("80", Form.incomplete_.Text)
@@ -44,7 +46,14 @@ Public Class SylaTroIniTests
                              Form.name_format.Text = "X"
                              Invoke(Form, "Btn_Reset_Click", Nothing, EventArgs.Empty)
                              Assert.Equal("P_M_D", Form.name_format.Text)
+                             ' Cancel on the out folder's dialog keeps the folder, whatever the dialog chose before.
+                             Form.FolderDialog.SelectedPath = Dir
+                             Answering(Sub() Form.Btn_out.PerformClick())
+                             Assert.Equal("C:\SylaTro\ok", Form.ok.Text)
                          End Sub)
+        Dim Values As Array = Nothing
+        Call New ClassINI(Dir & "provider.ini").GetValues("Astra", Values)
+        Assert.Equal(New String() {"11778", "27500", "V", "3/4", "POSITION_A", "OPTION_A", "LOW_BAND", "VERTICAL", "100 200"}, Values.Cast(Of String))
     End Sub
 
     <Fact>
@@ -110,6 +119,10 @@ Public Class SylaTroIniTests
                              Assert.True(Form.Visible)
                              Assert.Equal("Enter Window height.", Form.LabInfo.Text)
                              Assert.Same(Form.Panel_Appearance, Page(Form))
+                             ' A file that can't be written is told.
+                             Form.wh.Text = "600"
+                             Variables.PathINI = Dir & "missing\sylatro.ini"
+                             Assert.Equal(New String() {"Error"}, Answering(Sub() Form.Btn_Apply.PerformClick()))
                          End Sub)
         Assert.Equal(Before, File.ReadAllText(Dir & "sylatro.ini"))
     End Sub
