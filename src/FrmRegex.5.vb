@@ -84,6 +84,8 @@ Partial Public Class FrmRegex
     Private Sub FrmRegex_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         List_Regex.ItemHeight = 15
         List_Regex.Items.Clear()
+        ' Each opening starts browsing, with no rule selected to edit or delete.
+        BtnNo_Click(sender, e)
         ' The form is shown before loading starts, and loading is queued on the form's thread, so
         ' the Load handler returns without waiting for the file.
         Me.Show()

@@ -139,6 +139,8 @@ Public Class FrmRules
 
     Private Sub FrmRules_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         List_Rules.Items.Clear()
+        ' Each opening starts browsing, with no row selected to edit or delete.
+        C_Enabled(2)
         ' Rules load before the pattern list, so the combo is still empty while rows are first
         ' added.
         Load_Rules()
@@ -528,7 +530,8 @@ Public Class FrmRules
                 List_Rules.Enabled = 1 : Check_Allow.Enabled = 0 : Radio_M.Enabled = 0 : Radio_S.Enabled = 0
                 Text_IP.Enabled = 0 : Text_Min.Enabled = 0 : Text_Max.Enabled = 0 : Check_Block.Enabled = 0
                 Combo_Filter.Enabled = 0
-                Btn_Add.Enabled = 1 : Btn_Edit.Enabled = 1 : Btn_Del.Enabled = 1
+                ' Edit and Delete need a selected row.
+                Btn_Add.Enabled = 1 : Btn_Edit.Enabled = List_Rules.SelectedIndex > -1 : Btn_Del.Enabled = List_Rules.SelectedIndex > -1
                 Btn_No.Enabled = 0 : Btn_Yes.Enabled = 0
             Case Else : Return
         End Select

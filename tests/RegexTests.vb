@@ -146,6 +146,9 @@ Public Class RegexTests
                                    "80C080 t image/jpeg" & vbTab & vbTab & "jpg;Pictures;ALL"}, File.ReadAllLines(Dir & "regex.txt"))
         WhileShown(Form, Sub()
                              Loaded(Form, 2)
+                             ' Opened again with no rule selected, Delete deletes nothing.
+                             Form.Btn_Del.PerformClick()
+                             Form.BtnYes.PerformClick()
                              Assert.Equal(2, Form.List_Regex.Items.Count)
                              Form.List_Regex.SelectedIndex = 0
                              Assert.Equal("application/vnd.ms-word", Form.Text_Content.Text)

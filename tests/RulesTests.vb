@@ -88,6 +88,11 @@ Public Class RulesTests
         Dim Form As New FrmRules
         WhileShown(Form, Sub()
                              Split(Form)
+                             ' With no row selected, No leaves nothing to delete.
+                             Form.Btn_Add.PerformClick()
+                             Form.Btn_No.PerformClick()
+                             Form.Btn_Del.PerformClick()
+                             Form.Btn_Yes.PerformClick()
                              Form.Btn_Add.PerformClick()
                              Form.Text_IP.Text = ""
                              Form.Btn_Yes.PerformClick()
@@ -104,10 +109,17 @@ Public Class RulesTests
     Public Sub ReopenedAfterCancelTheSplitterAndTheSizeBoxesStillWork()
         Example()
         Dim Form As New FrmRules
-        WhileShown(Form, Sub() Form.Btn_Cancel.PerformClick())
+        WhileShown(Form, Sub()
+                             Form.List_Rules.SelectedIndex = 0
+                             Form.Btn_Cancel.PerformClick()
+                         End Sub)
         WhileShown(Form, Sub()
                              Split(Form)
                              Assert.True(Form.Panel_Edit.Visible)
+                             ' Opened again with no row selected, Delete deletes nothing.
+                             Form.Btn_Del.PerformClick()
+                             Form.Btn_Yes.PerformClick()
+                             Assert.Equal(3, Form.List_Rules.Items.Count)
                              Form.List_Rules.SelectedIndex = 0
                              Form.Btn_Edit.PerformClick()
                              Dim Key As New KeyPressEventArgs("K"c)
