@@ -133,6 +133,13 @@ Partial Public Class FrmRegex
     ''' </summary>
     Private components As System.ComponentModel.IContainer
 
+#Region "Composants Windows Form"
+#Region " Menus "
+
+#End Region
+
+#End Region
+
 #Region " Déclaration des variables "
 
     Private BTN, S, I As Integer            ' Les Boutons, souris et compteur.

@@ -9,6 +9,7 @@ Imports Editor_SylaTro.FrmSylaTroMain.Color_SylaTro
 Imports Editor_SylaTro.FrmSylaTroMain.Language
 Imports Editor_SylaTro.FrmSylaTroMain.Variables
 Imports System.Resources
+Imports System.Threading.Thread
 
 Partial Public Class FrmSylaTroINI
     Inherits System.Windows.Forms.Form
@@ -165,6 +166,14 @@ Partial Public Class FrmSylaTroINI
 
     'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer
+
+#End Region
+
+#Region " Code Windows Form Designer "
+
+#End Region
+
+#Region "Componentes do formulario"
 
 #End Region
 
