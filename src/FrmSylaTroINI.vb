@@ -4,10 +4,6 @@ Imports System.Drawing.Drawing2D
 Imports System.Drawing.Color
 Imports System.Drawing.Imaging
 Imports System.ComponentModel
-Imports Editor_SylaTro.FrmSylaTroMain
-Imports Editor_SylaTro.FrmSylaTroMain.Color_SylaTro
-Imports Editor_SylaTro.FrmSylaTroMain.Language
-Imports Editor_SylaTro.FrmSylaTroMain.Variables
 Imports System.Resources
 Imports System.Threading.Thread
 
