@@ -117,7 +117,7 @@ Public Class Balloon
         ni.hwnd = NotifyIcon.GetType.GetField("window", (System.Reflection.BindingFlags.NonPublic Or System.Reflection.BindingFlags.Instance)).GetValue(NotifyIcon).Handle
         ni.szInfo = Text
         ni.szInfoTitle = Title
-        ni.uCallbackMessage = New IntPtr(&H200)
+        ni.uCallbackMessage = New IntPtr(APIs.WM_MOUSEMOVE)
         ' Only NIF_INFO is set, so only the balloon fields apply; the icon and tooltip stay as
         ' they are.
         ni.uFlags = APIs.NIF_INFO

@@ -47,9 +47,9 @@ Public Class FrmMain
 #Region "Menu da Bandeja"
     Protected Overrides Sub WndProc(ByRef ss As System.Windows.Forms.Message)
         MyBase.WndProc(ss)
-        ' &H112 is WM_SYSCOMMAND, and 1001 is the ID that the About item gets in FrmMain_Load.
+        ' 1001 is the ID that the About item gets in FrmMain_Load.
         ' Default handling runs first, so the other system menu commands still work.
-        If ss.Msg = &H112 Then
+        If ss.Msg = WM_SYSCOMMAND Then
             If ss.WParam.ToString = "1001" Then
                 Me.FrmAbout.ShowDialog()
             End If
@@ -91,9 +91,9 @@ Public Class FrmMain
 
         TempFileInfo.Attributes = IO.FileAttributes.Temporary
         Dim hMenu As Integer = GetSystemMenu(Me.Handle.ToInt32, False)
-        ' &H800 adds a separator with ID 1000. The 1001 on the next line must match the check in
+        ' The separator gets ID 1000. The 1001 on the next line must match the check in
         ' WndProc.
-        AppendMenu(hMenu, &H800, 1000, "")
+        AppendMenu(hMenu, MFT_SEPARATOR, 1000, "")
         AppendMenu(hMenu, 0, 1001, "&About...")
         Me.Balloon.ShowBalloon("Editor SylaTro ", "Version 2.0.0", Editor_SylaTro.Balloon.BalloonTypes.InformationBalloon)
 

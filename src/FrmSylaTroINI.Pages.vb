@@ -339,7 +339,7 @@ Partial Public Class FrmSylaTroINI
                     If Not ProviderList.FindStringExact(AddProvider.Text) = -1 Then
                         ProviderList.SelectedIndex = ProviderList.FindStringExact(AddProvider.Text)
                         AddProvider.Focus()
-                        MsgBox("     This Provider was exist '" & AddProvider.Text & "'     ", 48, "Fond")
+                        MsgBox("     This Provider was exist '" & AddProvider.Text & "'     ", MsgBoxStyle.Exclamation, "Fond")
                         Exit Sub
                     End If
                 Else

@@ -20,7 +20,7 @@ Module Functions
         Catch ex As Exception
             ' A bad pattern shows a warning box and the function then returns Nothing instead of
             ' an empty string.
-            MsgBox(ex.Message, 48, "error")
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "error")
         End Try
     End Function
 
@@ -41,7 +41,7 @@ Module Functions
             Else
                 ' When the file is required but absent, the warning is shown and Nothing is
                 ' returned.
-                MsgBox("Can not found this file [ " & path & " ]", 48, "Error")
+                MsgBox("Can not found this file [ " & path & " ]", MsgBoxStyle.Exclamation, "Error")
             End If
         Else
             FilePath = path
