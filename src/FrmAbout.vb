@@ -5,7 +5,7 @@ Public Class FrmAbout
         Me.Close()
     End Sub
 
-    Private Sub About_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub FrmAbout_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Beep()
     End Sub
 

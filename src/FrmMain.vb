@@ -124,7 +124,7 @@ Public Class FrmMain
         Me.FrmSky.ShowDialog()
     End Sub
 
-    Private Sub BtnOpt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_Seting.Click
+    Private Sub Btn_Seting_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_Seting.Click
         ' Ok on a folder that exists moves the four files there; Cancel changes nothing. Mono keeps
         ' the result of the last opening, which a Cancel after an earlier Ok would return again.
         Me.FrmSetting.DialogResult = Windows.Forms.DialogResult.None

@@ -294,7 +294,7 @@ Public Class FrmRules
         FileLine()
     End Sub
 
-    Private Sub Check_Enabled_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Check_Allow.CheckedChanged
+    Private Sub Check_Allow_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Check_Allow.CheckedChanged
         FileLine()
     End Sub
 
@@ -326,7 +326,7 @@ Public Class FrmRules
         If e.Button = MouseButtons.Right Then Menu_Add.Show(Me.Text_Min, New Point(e.X, e.Y))
     End Sub
 
-    Private Sub Check_Groupext_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Check_Block.CheckedChanged
+    Private Sub Check_Block_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Check_Block.CheckedChanged
         FileLine()
     End Sub
 
@@ -338,7 +338,7 @@ Public Class FrmRules
         BTN = 0 : C_Enabled(0)
     End Sub
 
-    Private Sub Btn_Edit_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_Edit.Click
+    Private Sub Btn_Edit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_Edit.Click
         BTN = 1 : C_Enabled(0)
     End Sub
 

@@ -188,7 +188,7 @@ Partial Public Class FrmSylaTroINI
         name_format.Paste()
     End Sub
 
-    Private Sub Panel_1_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles Panel_Main.MouseHover
+    Private Sub Panel_Main_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles Panel_Main.MouseHover
         ' Every hover handler passes 10 as Info's first argument, while the input checks below
         ' pass 1. Keep that split when adding fields. The "Key Name ( ... )" part of a message
         ' tells the user which setting key the field edits, so it has to follow any change to that
@@ -224,7 +224,7 @@ Partial Public Class FrmSylaTroINI
         Info(10, "Allow NNTP," & vbCrLf & "Key Name ( nntp )")
     End Sub
 
-    Private Sub htttp_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles http.MouseHover
+    Private Sub http_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles http.MouseHover
         Info(10, "Allow HTTP," & vbCrLf & "Key Name ( htttp )")
     End Sub
 
@@ -232,7 +232,7 @@ Partial Public Class FrmSylaTroINI
         Info(10, "Allow Processor," & vbCrLf & "Key Name ( processor )")
     End Sub
 
-    Private Sub Panel_2_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles Panel_TimeOut.MouseHover
+    Private Sub Panel_TimeOut_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles Panel_TimeOut.MouseHover
         Info(10, "Set Time Out Setting.")
     End Sub
 
@@ -268,7 +268,7 @@ Partial Public Class FrmSylaTroINI
         Info(10, "Enter New  Time Out Of File Size 500M," & vbCrLf & "Key Name ( timeout_500m )")
     End Sub
 
-    Private Sub Panel_3_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles Panel_Appearance.MouseHover
+    Private Sub Panel_Appearance_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles Panel_Appearance.MouseHover
         Info(10, "Set SylaTro Appearance Setting.")
     End Sub
 
@@ -292,7 +292,7 @@ Partial Public Class FrmSylaTroINI
         Info(10, "Enter New Refresh Window Every ### MilliSecond," & vbCrLf & "Key Name ( refresh )")
     End Sub
 
-    Private Sub Panel_4_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles Panel_Colors.MouseHover
+    Private Sub Panel_Colors_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles Panel_Colors.MouseHover
         Info(10, "Customize SylaTro Colors," & vbCrLf & "Move Mouse On SylaTro Picture.")
     End Sub
 
@@ -368,7 +368,7 @@ Partial Public Class FrmSylaTroINI
         Info(10, "Enter New Keep Color," & vbCrLf & "Key Name ( c_keep )")
     End Sub
 
-    Private Sub Panel_5_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles Panel_Tuner.MouseHover
+    Private Sub Panel_Tuner_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles Panel_Tuner.MouseHover
         Info(10, "Set LNB Setting.")
     End Sub
 
