@@ -28,7 +28,7 @@ Public Class FrmMain
     ''' <summary>
     ''' Each dialog is created once and reused, so it keeps its state between openings.
     ''' </summary>
-    Private FrmSky As New FrmSylaTroINI
+    Private FrmSylaTroINI As New FrmSylaTroINI
     Private FrmSetting As New FrmSetting
     Private FrmRules As New FrmRules
     Private FrmRegex As New FrmRegex
@@ -45,12 +45,12 @@ Public Class FrmMain
     End Sub
 
 #Region "Menu da Bandeja"
-    Protected Overrides Sub WndProc(ByRef ss As System.Windows.Forms.Message)
-        MyBase.WndProc(ss)
+    Protected Overrides Sub WndProc(ByRef m As System.Windows.Forms.Message)
+        MyBase.WndProc(m)
         ' 1001 is the ID that the About item gets in FrmMain_Load.
         ' Default handling runs first, so the other system menu commands still work.
-        If ss.Msg = WM_SYSCOMMAND Then
-            If ss.WParam.ToString = "1001" Then
+        If m.Msg = WM_SYSCOMMAND Then
+            If m.WParam.ToString = "1001" Then
                 Me.FrmAbout.ShowDialog()
             End If
         End If
@@ -121,7 +121,7 @@ Public Class FrmMain
     End Sub
 
     Private Sub BtnSkynetini_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnSkynetini.Click
-        Me.FrmSky.ShowDialog()
+        Me.FrmSylaTroINI.ShowDialog()
     End Sub
 
     Private Sub Btn_Seting_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_Seting.Click
@@ -183,7 +183,7 @@ Public Class FrmMain
         Me.FrmRegex.ShowDialog()
     End Sub
     Private Sub Menu_SylaTro_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Menu_SylaTro.Click
-        Me.FrmSky.ShowDialog()
+        Me.FrmSylaTroINI.ShowDialog()
 
     End Sub
 

@@ -78,20 +78,20 @@ Public Class FrmRules
     End Sub
 
     Public Sub BColor(ByVal G As Graphics, ByVal C As Control, ByVal ColorTop As Color, ByVal ColorBottom As Color, ByVal Plus As Integer)
-        Dim lgbTitle As Drawing2D.LinearGradientBrush
+        Dim B As Drawing2D.LinearGradientBrush
         Dim W As Integer = C.Width
         ' The gradient runs Plus pixels past the control's bottom, so the fill never reaches
         ' ColorBottom. For example, the 13-pixel splitter with Plus 20 shows only the top 13 of 33
         ' pixels of the blend.
-        lgbTitle = New Drawing2D.LinearGradientBrush(New Point(0, 0), New Point(0, C.Height + Plus), ColorTop, ColorBottom)
-        G.FillRectangle(lgbTitle, 0, 0, W, C.Height)
-        lgbTitle.Dispose()
+        B = New Drawing2D.LinearGradientBrush(New Point(0, 0), New Point(0, C.Height + Plus), ColorTop, ColorBottom)
+        G.FillRectangle(B, 0, 0, W, C.Height)
+        B.Dispose()
     End Sub
 
     Private Sub Load_Rules()
         If Not File.Exists(PathRules) Then Exit Sub
-        Dim Obj As StreamReader = File.OpenText(PathRules)
-        Dim View As String = Obj.ReadLine
+        Dim Reader As StreamReader = File.OpenText(PathRules)
+        Dim View As String = Reader.ReadLine
         While View IsNot Nothing
             ' Spaces become tabs so the patterns below can treat fields as tab-separated. Because
             ' this runs first, the two- and three-space replacements find nothing left to replace.
@@ -129,11 +129,11 @@ Public Class FrmRules
             If Not sFrom = vbNullString Then
                 List_Rules.Items.Add(New GetList(sView, sFrom.Trim(CChar(vbTab)), sIP, sMin, sMax, sFilter, sBlock), State)
             End If
-            View = Obj.ReadLine
+            View = Reader.ReadLine
         End While
-        Obj.Close()
+        Reader.Close()
         ListChanged()
-        Obj = Nothing : View = Nothing : sView = Nothing : sAllow = Nothing : State = Nothing
+        Reader = Nothing : View = Nothing : sView = Nothing : sAllow = Nothing : State = Nothing
         sFrom = Nothing : sIP = Nothing : sMin = Nothing : sMax = Nothing : sFilter = Nothing : sBlock = Nothing
     End Sub
 
@@ -150,44 +150,44 @@ Public Class FrmRules
     Private Sub LoadRegex()
         If Not File.Exists(PathRegex) Then Exit Sub
         Try
-            Dim return_V As String
-            Dim Obj As StreamReader = File.OpenText(PathRegex)
-            return_V = Obj.ReadLine
-            While return_V IsNot Nothing
-                return_V = return_V.Trim
+            Dim Line As String
+            Dim Reader As StreamReader = File.OpenText(PathRegex)
+            Line = Reader.ReadLine
+            While Line IsNot Nothing
+                Line = Line.Trim
                 ' Lines of eight characters or fewer are ignored by both passes.
-                If return_V.Length > 8 Then
+                If Line.Length > 8 Then
                     ' First pass takes the text after the first ";" up to the next ";" or the end
                     ' of the line.
-                    return_V = GetRegex("(?<=(;)).*?(?=;|$)".Trim, return_V)
-                    If Not return_V = vbNullString And Combo_Filter.FindString(return_V) = -1 Then _
-                    Combo_Filter.Items.Add(return_V)
+                    Line = GetRegex("(?<=(;)).*?(?=;|$)".Trim, Line)
+                    If Not Line = vbNullString And Combo_Filter.FindString(Line) = -1 Then _
+                    Combo_Filter.Items.Add(Line)
                 End If
-                return_V = Obj.ReadLine
+                Line = Reader.ReadLine
             End While
-            Obj.Close()
+            Reader.Close()
         Catch ex As Exception
             ' A failure in the first pass is only reported, and the second pass still runs.
             MsgBox("LoadRegex : " & ex.Message, MsgBoxStyle.Exclamation)
         End Try
         Try
-            Dim return_V As String
-            Dim Obj As StreamReader = File.OpenText(PathRegex)
-            return_V = Obj.ReadLine
-            While Not return_V Is Nothing
-                return_V = return_V.Trim
-                If return_V.Length > 8 Then
+            Dim Line As String
+            Dim Reader As StreamReader = File.OpenText(PathRegex)
+            Line = Reader.ReadLine
+            While Not Line Is Nothing
+                Line = Line.Trim
+                If Line.Length > 8 Then
                     ' Second pass takes the text before ";" on lines shaped as a hex field, "b" or
                     ' "t", one token, then text.
-                    return_V = GetRegex("(?<=^([0-9a-fA-F]+)\s+([bt])\s+(\S+)\s+)[^\t].*?(?=;.*$)".Trim, return_V)
+                    Line = GetRegex("(?<=^([0-9a-fA-F]+)\s+([bt])\s+(\S+)\s+)[^\t].*?(?=;.*$)".Trim, Line)
                     ' FindString ignores case and matches prefixes, so an entry is also skipped
                     ' when it begins like one already listed.
-                    If Not return_V = vbNullString And Combo_Filter.FindString(return_V.Trim) = -1 Then _
-                    Combo_Filter.Items.Add(return_V)
+                    If Not Line = vbNullString And Combo_Filter.FindString(Line.Trim) = -1 Then _
+                    Combo_Filter.Items.Add(Line)
                 End If
-                return_V = Obj.ReadLine
+                Line = Reader.ReadLine
             End While
-            Obj.Close()
+            Reader.Close()
             ' Sorting is switched on only after both passes have filled the list.
             Combo_Filter.Sorted = 1
         Catch ex As Exception

@@ -3,33 +3,32 @@ Partial Public Class FrmSylaTroINI
 
     ''' <summary>
     ''' Refreshes the "count : selection" label and the delete/search buttons for one of the two PID
-    ''' lists. SelectedIndexChange picks the list: 0 is Prov_ListPid and 1 is ListPid, and any other
-    ''' value changes no control. The local SelectedIndex holds the item count and the local
-    ''' ListCount holds the list's selected index.
+    ''' lists. ListSide picks the list: 0 is Prov_ListPid and 1 is ListPid, and any other value
+    ''' changes no control.
     ''' </summary>
-    Private Sub ListPidChanged(ByVal SelectedIndexChange As Integer)
-        Dim ListCount As Integer
+    Private Sub ListPidChanged(ByVal ListSide As Integer)
+        Dim SelIndex As Integer
         Dim Text1, Text2 As String
-        Dim SelectedIndex As Integer
-        Select Case SelectedIndexChange
+        Dim ItemCount As Integer
+        Select Case ListSide
             Case 0
-                SelectedIndex = Prov_ListPid.Items.Count
-                ListCount = Prov_ListPid.SelectedIndex
+                ItemCount = Prov_ListPid.Items.Count
+                SelIndex = Prov_ListPid.SelectedIndex
             Case 1
-                SelectedIndex = ListPid.Items.Count
-                ListCount = ListPid.SelectedIndex
+                ItemCount = ListPid.Items.Count
+                SelIndex = ListPid.SelectedIndex
         End Select
         ' Pads the item count to two digits: 0 gives "00" and 7 gives "07". Counts of 10 or more
         ' are shown unpadded, so 125 stays "125". A count is never negative, so it always lands in
         ' the 0 To 9 or Is >= 9 branch, and 9 takes the first one and becomes "09".
-        Select Case SelectedIndex
+        Select Case ItemCount
             Case -1
                 Text1 = "00"
                 Text2 = "00"
             Case 0 To 9
-                Text1 = "0" & SelectedIndex
+                Text1 = "0" & ItemCount
             Case Is >= 9
-                Text1 = CStr(SelectedIndex)
+                Text1 = CStr(ItemCount)
             Case Else
                 Text1 = "00"
         End Select
@@ -37,41 +36,41 @@ Partial Public Class FrmSylaTroINI
         ' gives "01", index 8 gives "09" and index 9 gives "10". Example: 12 items with the third
         ' one selected reads "12 : 03". This always assigns Text2, replacing anything set in the
         ' count branch above.
-        Select Case ListCount
+        Select Case SelIndex
             Case -1
-                Text2 = "0" & CStr(ListCount + 1)
+                Text2 = "0" & CStr(SelIndex + 1)
             Case 0 To 8
-                Text2 = "0" & CStr(ListCount + 1)
+                Text2 = "0" & CStr(SelIndex + 1)
             Case Is >= 8
-                Text2 = CStr(ListCount + 1)
+                Text2 = CStr(SelIndex + 1)
             Case Else
                 Text2 = "00"
         End Select
-        Select Case SelectedIndexChange
+        Select Case ListSide
             Case 0
                 Prov_PidCount.Text = Text1 & " : " & Text2
                 ' Delete needs a selected item. The check below also turns it off for an empty
                 ' list, where the list's own SelectedIndex property is -1 anyway.
-                Btn_Prov_DelPid.Enabled = ListCount > -1
-                If SelectedIndex = 0 Then
+                Btn_Prov_DelPid.Enabled = SelIndex > -1
+                If ItemCount = 0 Then
                     Btn_Prov_DelPid.Enabled = False
                 End If
             Case 1
                 PidCount.Text = Text1 & " : " & Text2
                 ' An empty main list disables both delete and search. Otherwise search stays
                 ' available and delete still needs a selection.
-                If SelectedIndex = 0 Then
+                If ItemCount = 0 Then
                     Btn_DelPid.Enabled = False
                     Btn_SearchPid.Enabled = False
                 Else
-                    Btn_DelPid.Enabled = ListCount > -1
+                    Btn_DelPid.Enabled = SelIndex > -1
                     Btn_SearchPid.Enabled = True
                 End If
         End Select
         Text1 = Nothing
         Text2 = Nothing
-        SelectedIndex = Nothing
-        ListCount = Nothing
+        ItemCount = Nothing
+        SelIndex = Nothing
     End Sub
 
     Private Sub Btn_FileName_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Btn_FileName.MouseUp

@@ -299,14 +299,14 @@ Partial Public Class FrmSylaTroINI
     End Sub
 
     Private Sub Btn_Prov_DelPid_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_Prov_DelPid.Click
-        Dim i_i As Integer = Prov_ListPid.SelectedIndex
+        Dim SelIndex As Integer = Prov_ListPid.SelectedIndex
         Try
-            If Not i_i = -1 Then
-                Prov_ListPid.Items.RemoveAt(i_i)
+            If Not SelIndex = -1 Then
+                Prov_ListPid.Items.RemoveAt(SelIndex)
                 ' Reselecting the same index moves the selection to the next item. When the last
                 ' item was removed, this throws and the Catch selects the one before it, or -1
                 ' when the list is now empty.
-                Prov_ListPid.SelectedIndex = i_i
+                Prov_ListPid.SelectedIndex = SelIndex
                 Btn_ProvSave.Enabled = True
             Else
                 MsgBeep(70)
@@ -315,7 +315,7 @@ Partial Public Class FrmSylaTroINI
                 GoTo 1
             End If
         Catch ex As Exception
-            Prov_ListPid.SelectedIndex = i_i - 1
+            Prov_ListPid.SelectedIndex = SelIndex - 1
             Btn_ProvSave.Enabled = True
         End Try
 0:      ListPidChanged(0)
@@ -530,20 +530,20 @@ Partial Public Class FrmSylaTroINI
     End Sub
 
     Private Sub Btn_DelPid_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_DelPid.Click
-        Dim i_i_i As Integer = ListPid.SelectedIndex
+        Dim SelIndex As Integer = ListPid.SelectedIndex
         Try
-            If Not i_i_i = -1 Then
-                ListPid.Items.RemoveAt(i_i_i)
+            If Not SelIndex = -1 Then
+                ListPid.Items.RemoveAt(SelIndex)
                 ' This follows the same pattern as the provider list: the next item is selected,
                 ' or on failure the previous one, or -1 once the list is empty.
-                ListPid.SelectedIndex = i_i_i
+                ListPid.SelectedIndex = SelIndex
             Else
                 AddPid.Focus()
                 Info(1, "Please add new Pid.")
                 GoTo 1
             End If
         Catch ex As Exception
-            ListPid.SelectedIndex = i_i_i - 1
+            ListPid.SelectedIndex = SelIndex - 1
         End Try
 0:      AddPid.Focus() : ListPidChanged(1)
 1:

@@ -12,9 +12,9 @@ Module Functions
     End Function
 
 
-    Function GetRegex(ByVal Pattren As String, ByVal From As String) As String
+    Function GetRegex(ByVal Pattern As String, ByVal From As String) As String
         Try
-            Dim RGX As New Regex(Pattren)
+            Dim RGX As New Regex(Pattern)
             'Return The First Match, if no match retur empty string
             Return RGX.Match(From).Value.ToString()
         Catch ex As Exception

@@ -15,7 +15,7 @@ Public Class MainTests
         Dim Main As FrmMain = ShownMain()
         Example()
         Try
-            For Each Job In New Object()() {New Object() {"FrmSky", Main.BtnSkynetini, Main.Menu_SylaTro}, New Object() {"FrmRegex", Main.BtnRegex, Main.Menu_Regex}, _
+            For Each Job In New Object()() {New Object() {"FrmSylaTroINI", Main.BtnSkynetini, Main.Menu_SylaTro}, New Object() {"FrmRegex", Main.BtnRegex, Main.Menu_Regex}, _
                                             New Object() {"FrmRules", Main.Btn_Rules, Main.Menu_Rules}, New Object() {"FrmSetting", Main.Btn_Seting, Nothing}}
                 Dim Opened As Func(Of Integer) = Closing(CType(Field(Main, CStr(Job(0))), Form))
                 CType(Job(1), Button).PerformClick()
