@@ -100,8 +100,6 @@ Public Class ClassINI
                                 ByVal DefaultValue As String) As String
         Dim RetVal As Integer
         Dim Buffer As Byte()
-        Dim TmpValue As String
-        TmpValue = DefaultValue
         ' ReDim allocates Buffer_Len + 1 bytes, one more than the API is told it may use.
         ReDim Buffer(Buffer_Len)
         ' Declare defaults to the ANSI entry point, so the buffer holds single bytes and RetVal is

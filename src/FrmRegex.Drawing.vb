@@ -74,11 +74,10 @@ Partial Public Class FrmRegex
     Public Sub BColor(ByVal G As Graphics, ByVal C As Control, ByVal ColorTop As Color, _
                       ByVal ColorBottom As Color, ByVal Plus As Integer)
         Dim B As LinearGradientBrush
-        Dim W As Integer = C.Width
 
         B = New LinearGradientBrush(New Point(0, 0), New Point(0, C.Height + Plus), _
                                     ColorTop, ColorBottom)
-        G.FillRectangle(B, 0, 0, W, C.Height)
+        G.FillRectangle(B, 0, 0, C.Width, C.Height)
         B.Dispose()
     End Sub
 

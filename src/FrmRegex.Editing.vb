@@ -384,7 +384,7 @@ Partial Public Class FrmRegex
         ColorDlg.Color = Pic_Color.BackColor
         If ColorDlg.ShowDialog = Windows.Forms.DialogResult.OK Then
             Pic_Color.BackColor = ColorDlg.Color
-            Text_Color.Text = VBToHTML(Pic_Color.BackColor).ToString
+            Text_Color.Text = VBToHTML(Pic_Color.BackColor)
         End If
     End Sub
 

@@ -79,12 +79,11 @@ Public Class FrmRules
 
     Public Sub BColor(ByVal G As Graphics, ByVal C As Control, ByVal ColorTop As Color, ByVal ColorBottom As Color, ByVal Plus As Integer)
         Dim B As Drawing2D.LinearGradientBrush
-        Dim W As Integer = C.Width
         ' The gradient runs Plus pixels past the control's bottom, so the fill never reaches
         ' ColorBottom. For example, the 13-pixel splitter with Plus 20 shows only the top 13 of 33
         ' pixels of the blend.
         B = New Drawing2D.LinearGradientBrush(New Point(0, 0), New Point(0, C.Height + Plus), ColorTop, ColorBottom)
-        G.FillRectangle(B, 0, 0, W, C.Height)
+        G.FillRectangle(B, 0, 0, C.Width, C.Height)
         B.Dispose()
     End Sub
 
@@ -563,7 +562,6 @@ Public Class FrmRules
     End Sub
 
     Private Sub Save()
-        Dim GetText As String
         Dim ToText As StreamWriter = Nothing
         Try
             ' CreateText replaces the whole rules file with the current list. A failed save shows
@@ -606,7 +604,7 @@ Public Class FrmRules
                 ToText.WriteLine(GetNetFilter)
             Next
             ToText.Close()
-            GetFilterMS = Nothing : GetText = Nothing : GetNetFilter = Nothing : Get_Filter = Nothing : ToText = Nothing
+            GetFilterMS = Nothing : GetNetFilter = Nothing : Get_Filter = Nothing : ToText = Nothing
         Catch ex As Exception
             If ToText IsNot Nothing Then ToText.Close()
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Error")

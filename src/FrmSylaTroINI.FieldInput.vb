@@ -78,8 +78,7 @@ Partial Public Class FrmSylaTroINI
         ' Show takes its point in the anchor control's coordinates, so the menu opens under the
         ' pointer.
         If e.Button = MouseButtons.Right Then
-            Dim p As New Point(e.X, e.Y)
-            Menu_FileName.Show(Btn_FileName, p)
+            Menu_FileName.Show(Btn_FileName, New Point(e.X, e.Y))
         End If
     End Sub
 
@@ -535,8 +534,7 @@ Partial Public Class FrmSylaTroINI
         ' digits followed by one size letter. Example: with "512" the key "M" passes and gives
         ' "512M"; with "512M" every later key is swallowed with a beep, whatever it is. The
         ' pattern matches the whole text and ignores where the caret is.
-        Dim x As Boolean = System.Text.RegularExpressions.Regex.IsMatch(incomplete_min_size.Text, "^(\d+[b|B|k|K|m|M|g|G])$")
-        If (x) Then
+        If System.Text.RegularExpressions.Regex.IsMatch(incomplete_min_size.Text, "^(\d+[b|B|k|K|m|M|g|G])$") Then
             e.Handled = True
             Beep()
             Info(1, "Please enter any number and any character from [ B K M G ],")

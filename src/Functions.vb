@@ -6,7 +6,7 @@ Module Functions
     ''' leading "#".
     ''' </summary>
     Function VBToHTML(ByVal VBColor As System.Drawing.Color) As String '轉換 .Net 顏色碼為 HTML 顏色碼
-        Dim Color As String = Hex(Val(ColorTranslator.ToWin32(VBColor)))
+        Dim Color As String = Hex(ColorTranslator.ToWin32(VBColor))
         If Len(Color) < 6 Then Color = New String("0", 6 - Len(Color)) + Color
         VBToHTML = Mid$(Color, 5, 2) + Mid$(Color, 3, 2) + Mid$(Color, 1, 2)
     End Function
@@ -16,7 +16,7 @@ Module Functions
         Try
             Dim RGX As New Regex(Pattern)
             'Return The First Match, if no match retur empty string
-            Return RGX.Match(From).Value.ToString()
+            Return RGX.Match(From).Value
         Catch ex As Exception
             ' A bad pattern shows a warning box and the function then returns Nothing instead of
             ' an empty string.
@@ -91,7 +91,6 @@ Module Functions
 
     Public Function FormatBytes(ByVal bytes As Double) As String    '顯示大小轉換: 傳回字串
         Dim arrUnits() As String = New String() {"Bytes", "KB", "MB", "GB", "TB"}
-        bytes = CDbl(bytes)
         Dim numIndex As Integer = UBound(arrUnits)
         ' Tries units from TB downwards and uses the first whose size fits; e.g. 1536 gives "1.50
         ' KB".
