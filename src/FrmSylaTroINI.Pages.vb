@@ -310,17 +310,16 @@ Partial Public Class FrmSylaTroINI
                 Btn_ProvSave.Enabled = True
             Else
                 MsgBeep(70)
-                ' With nothing selected, this jumps past the ListPidChanged call and the focus
-                ' change.
-                GoTo 1
+                ' With nothing selected, this returns before the ListPidChanged call and the
+                ' focus change.
+                Exit Sub
             End If
         Catch ex As Exception
             Prov_ListPid.SelectedIndex = SelIndex - 1
             Btn_ProvSave.Enabled = True
         End Try
-0:      ListPidChanged(0)
+        ListPidChanged(0)
         Prov_AddPid.Focus()
-1:
     End Sub
 
     Private Sub Prov_ListPid_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Prov_ListPid.SelectedIndexChanged
@@ -540,13 +539,12 @@ Partial Public Class FrmSylaTroINI
             Else
                 AddPid.Focus()
                 Info(1, "Please add new Pid.")
-                GoTo 1
+                Exit Sub
             End If
         Catch ex As Exception
             ListPid.SelectedIndex = SelIndex - 1
         End Try
-0:      AddPid.Focus() : ListPidChanged(1)
-1:
+        AddPid.Focus() : ListPidChanged(1)
     End Sub
 
     Private Sub Btn_SearchPid_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_SearchPid.Click
