@@ -8,7 +8,7 @@ Partial Public Class FrmSylaTroINI
 #Region " Load From INI File "
     ''' <summary>
     ''' Fills every page from sylatro.ini and provider.ini. sylatro.ini has no section line, so its
-    ''' text is read through TempFile under "[Main]", the 6 characters that SaveChaned drops when it
+    ''' text is read through TempFile under "[Main]", the 6 characters that SaveChanged drops when it
     ''' copies TempFile back to PathINI.
     ''' </summary>
     Private Sub FrmSylaTroINI_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load

@@ -67,21 +67,21 @@ Partial Public Class FrmSylaTroINI
         Me.Close()
     End Sub
     ''' <summary>
-    ''' Apply and OK differ only in the SaveAndClose flag, which must be set before SaveChaned runs.
+    ''' Apply and OK differ only in the SaveAndClose flag, which must be set before SaveChanged runs.
     ''' </summary>
     Private Sub Btn_Apply_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_Apply.Click
         SaveAndClose = False
-        SaveChaned()
+        SaveChanged()
     End Sub
     Private Sub Btn_OK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_OK.Click
         SaveAndClose = True
-        SaveChaned()
+        SaveChanged()
     End Sub
     ''' <summary>
     ''' The settings file is replaced only from TempFile, and only when SetINI leaves NoError True;
     ''' otherwise PathINI is left untouched.
     ''' </summary>
-    Private Sub SaveChaned()
+    Private Sub SaveChanged()
         Try
             SetINI()
             If Not NoError Then Exit Sub
